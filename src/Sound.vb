@@ -1,0 +1,119 @@
+Public Class Sound
+
+    Dim Syuuhasuu As String  '音の高さを周波数で指定するとき
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim syuuha As Integer
+        Dim wav As String
+        'テキストボックスの選択文字数
+        If ComboBox1.Text = "" Or ComboBox2.Text = "" Or ComboBox3.Text = "" Or ComboBox4.Text = "" Then
+            MsgBox("どこかが記載不十分です")
+            Exit Sub
+        End If
+
+        Dim p As Integer, syoribangou As String, text As String, seikei As String
+        Dim ondai2 As Integer
+        ' The insertion point is the end of the selection, so the selected text is kept and the
+        ' new code goes after it.
+        p = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        syoribangou = Form1.TextBox1.SelectedText
+
+        wav = ComboBox2.SelectedItem
+
+        Dim tyuni As String = ""
+        ' Octave items come from Str and carry a leading space, which Val skips.
+        ondai2 = Val(ComboBox3.SelectedItem)
+        ' Each octave step appends "+12", so octave 2 with note RE emits "RE+12+12" and the
+        ' assembler adds 24 to the note value.
+        For k = 0 To ondai2 - 1
+            tyuni = tyuni & "+12"
+        Next
+
+        ' The "FLQ" item gives 0 through Val.
+        Dim oct As Integer = Val(ComboBox4.SelectedItem)
+        seikei = ComboBox1.SelectedItem
+
+        Dim paramater As String
+        If seikei = "ノイズ" Then
+            ' For noise the note appears only in the trailing comment.
+            paramater = vbCrLf + vbTab + "lda #%10000101" + vbCrLf + vbTab + "sta $400E" + vbCrLf + vbTab + "lda #%00011000" + vbCrLf + vbTab + "sta $400F" + vbCrLf + vbTab + "lda #$FF" + vbCrLf + vbTab + "sta $4015" + vbCrLf + vbTab + ";ノート" + wav + "を再生します" + vbCrLf
+        Else
+
+            If ComboBox3.Text = "" Then
+                '周波数方式
+                syuuha = 1790000 / ((oct + 1) * 16)
+                paramater = vbTab + "lda #LOW(" + Str(syuuha) + ")" + vbCrLf _
+                + vbTab + "sta $4002" + vbCrLf _
+                + vbTab + "lda #HIGH(" + Str(syuuha) + ")" _
+                + vbCrLf + vbTab + "sta $4003" + vbCrLf _
+                + vbTab + ";jsr SoundPlay" + vbCrLf _
+                + vbTab + "lda #$FF" + vbCrLf _
+                + vbTab + "sta $4015" + vbCrLf _
+                + vbTab + ";周波数" + Str(oct) + "を再生します"
+            ElseIf seikei = "矩形波1" Then
+                paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
+            ElseIf seikei = "矩形波2" Then
+                paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
+            ElseIf seikei = "三角波" Then
+                ' The Double quotient is rounded when stored in the Integer; for example 110 gives
+                ' 1790000 / (111 * 32) = 503.94, stored as 504.
+                syuuha = 1790000 / ((oct + 1) * 32)
+                paramater = vbTab + "lda #LOW(" + Str(syuuha) + ")" + vbCrLf _
+                + vbTab + "sta $400A" + vbCrLf _
+                + vbTab + "lda #HIGH(" + Str(syuuha) + ")" _
+                + vbCrLf + vbTab + "sta $400B" + vbCrLf _
+                + vbTab + ";jsr SoundPlay" + vbCrLf _
+                + vbTab + "lda #$FF" + vbCrLf _
+                + vbTab + "sta $4015" + vbCrLf
+            End If
+        End If
+
+        text = paramater
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(p, text)
+        ' Assigning Text resets the caret, so it is put back at the start of the inserted code.
+        Form1.TextBox1.Select(p, 0)
+        Form1.TextBox1.Focus() '再度テキストボックスをアクティブにする
+        Form1.TextBox1.ScrollToCaret() '選択箇所までスクロールする
+
+        '関連フォームの非表示
+        Me.Hide() '自信を閉じる
+        NesProc.Hide() '自分を呼び出した親フォームを閉じる
+
+    End Sub
+
+    Private Sub Sound_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ComboBox1.Items.Add("矩形波1")
+        ComboBox1.Items.Add("矩形波2")
+        ComboBox1.Items.Add("三角波")
+        ComboBox1.Items.Add("ノイズ")
+
+        Dim rate As Double = 220
+        Dim srt(48) As String
+
+        ' These names are emitted verbatim after "lda #", so renaming one changes the generated
+        ' assembly.
+        srt(0) = "DO" : srt(1) = "DOS" : srt(2) = "RE" : srt(3) = "RES" : srt(4) = "MI" : srt(5) = "FA" : srt(6) = "FAS" : srt(7) = "SO" : srt(8) = "SOS" : srt(9) = "RA" : srt(10) = "RAS"
+
+        For i As Integer = 1 To 11
+            Dim temp As String = srt(i - 1)
+            ComboBox2.Items.Add(temp)
+        Next
+
+        Dim oct2 As String
+        For i As Integer = 0 To 5
+            oct2 = Str(i)
+            ComboBox3.Items.Add(oct2)
+        Next
+
+        'ノイズ
+        ComboBox4.Items.Add("FLQ")
+        For i As Integer = 110 To 2001
+            ComboBox4.Items.Add(i)
+        Next
+
+    End Sub
+
+
+    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
+
+    End Sub
+End Class

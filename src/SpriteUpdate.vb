@@ -1,0 +1,37 @@
+Public Class SpriteUpdate
+
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+        If TextVariaP.Text = "" Or TextVariaT.Text = "" Or TextVariaX.Text = "" Or TextVariaY.Text = "" Then
+
+            MsgBox("TextBoxに入力されていません")
+            Exit Sub
+
+        End If
+
+        ' Inserting after the selection keeps any selected text.
+        Dim SearchStart As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+
+        Dim str As String
+        Dim at As String
+        Dim at2 As String
+
+        str = Form1.TextBox1.Text
+        at = ""
+        ' Each pair is an immediate load then a store, so TextPal "3" with TextVariaP "pal" gives
+        ' "lda #3", "sta pal".
+        at = "	lda #" + TextPal.Text + vbCrLf + "	sta " + TextVariaP.Text + vbCrLf + "	lda #" + TextOBJNum.Text + vbCrLf + "	sta " + TextVariaT.Text + vbCrLf + "	lda #" + TextX.Text + vbCrLf + "	sta " + TextVariaX.Text + vbCrLf + "	lda #" + TextY.Text + vbCrLf + "	sta " + TextVariaY.Text + vbCrLf
+
+        at2 = at
+        Dim TextAdd As String
+        TextAdd = at2
+        ' Setting Text resets the caret, hence the Select below.
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SearchStart, TextAdd)
+        Form1.TextBox1.Select(SearchStart, 0)
+        Form1.TextBox1.Focus()
+        Form1.TextBox1.ScrollToCaret()
+
+        Me.Hide()
+        NesProc.Hide()
+
+    End Sub
+End Class
