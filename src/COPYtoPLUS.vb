@@ -1,9 +1,8 @@
 Public Class COPYtoPLUS
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' INSLOCAL is never assigned, so it stays 0 and the code always goes at the very start of
-        ' the editor text.
-        Dim INSLOCAL As Integer
+        ' The code goes after the end of the selection, so selected text is kept.
+        Dim INSLOCAL As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
         Dim INS As String = ""
         If RadioCOPY.Checked = True Then
             INS = vbTab + "LDA " + TextSRC.Text + vbNewLine + vbTab + "STA " + TextDEST.Text + vbNewLine

@@ -153,7 +153,7 @@ Public Class LabelAndJump
             ' Hide keeps this instance, so Load does not run again on the next Show. AfterFlag and
             ' the filled lists carry over.
             Me.Hide()
-            NesEvent.Hide()
+            NesProc.Hide()
 
         End If
     End Sub

@@ -310,4 +310,118 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
 
     Private Sub ComboOct_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboOct.SelectedIndexChanged
     End Sub
+
+    ''' <summary>
+    ''' Plays octwav(row, col) and, while REC is checked, records the note and the current length
+    ''' as ButtonRest does. The note is written as Sound writes it: the name, then "+12" per row.
+    ''' </summary>
+    Private Sub PlayNote(ByVal row As Integer, ByVal col As Integer)
+        PlaySound(octwav(row, col), 0, SND_ASYNC)
+        If CheckRec.Checked = True Then
+            Dim noteNames() As String = {"DO", "DOS", "RE", "RES", "MI", "FA", "FAS", "SO", "SOS", "RA", "RAS", "SI"}
+            Dim note As String = noteNames(col)
+            For k As Integer = 1 To row
+                note = note & "+12"
+            Next
+            TextBox1.Text += vbTab + ".db " + note + vbCrLf
+            TextBox2.Text += vbTab + ".db " + str99(ComboLen.SelectedIndex) + vbCrLf
+        End If
+    End Sub
+
+    ' The keys whose names end in 1 play the chosen octave (row Index); the others play the octave above.
+    Private Sub ButtonC1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 0)
+    End Sub
+
+    Private Sub ButtonCS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 1)
+    End Sub
+
+    Private Sub ButtonD1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 2)
+    End Sub
+
+    Private Sub ButtonDS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 3)
+    End Sub
+
+    Private Sub ButtonE1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 4)
+    End Sub
+
+    Private Sub ButtonF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 5)
+    End Sub
+
+    Private Sub ButtonFS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 6)
+    End Sub
+
+    Private Sub ButtonG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 7)
+    End Sub
+
+    Private Sub ButtonGS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 8)
+    End Sub
+
+    Private Sub ButtonA1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 9)
+    End Sub
+
+    Private Sub ButtonAS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 10)
+    End Sub
+
+    Private Sub ButtonB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index, 11)
+    End Sub
+
+    Private Sub ButtonC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 0)
+    End Sub
+
+    Private Sub ButtonCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 1)
+    End Sub
+
+    Private Sub ButtonD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 2)
+    End Sub
+
+    Private Sub ButtonDS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 3)
+    End Sub
+
+    Private Sub ButtonE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 4)
+    End Sub
+
+    Private Sub ButtonF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 5)
+    End Sub
+
+    Private Sub ButtonFS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 6)
+    End Sub
+
+    Private Sub ButtonG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 7)
+    End Sub
+
+    Private Sub ButtonGS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 8)
+    End Sub
+
+    Private Sub ButtonA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 9)
+    End Sub
+
+    Private Sub ButtonAS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 10)
+    End Sub
+
+    Private Sub ButtonB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PlayNote(Index + 1, 11)
+    End Sub
 End Class

@@ -42,6 +42,10 @@ Partial Class NesProc
         Me.Button23 = New System.Windows.Forms.Button()
         Me.Button24 = New System.Windows.Forms.Button()
         Me.Button25 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button16 = New System.Windows.Forms.Button()
+        Me.Button22 = New System.Windows.Forms.Button()
+        Me.Button27 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Button2
@@ -224,11 +228,51 @@ Partial Class NesProc
         Me.Button25.Text = "スプライトの更新"
         Me.Button25.UseVisualStyleBackColor = True
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(12, 24)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(102, 33)
+        Me.Button1.TabIndex = 0
+        Me.Button1.Text = "スプライト移動"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button16
+        '
+        Me.Button16.Location = New System.Drawing.Point(120, 102)
+        Me.Button16.Name = "Button16"
+        Me.Button16.Size = New System.Drawing.Size(102, 33)
+        Me.Button16.TabIndex = 36
+        Me.Button16.Text = "８ビットの２＾Ｎの剰余"
+        Me.Button16.UseVisualStyleBackColor = True
+        '
+        'Button22
+        '
+        Me.Button22.Location = New System.Drawing.Point(228, 141)
+        Me.Button22.Name = "Button22"
+        Me.Button22.Size = New System.Drawing.Size(102, 33)
+        Me.Button22.TabIndex = 37
+        Me.Button22.Text = "SwapRem交換と代入"
+        Me.Button22.UseVisualStyleBackColor = True
+        '
+        'Button27
+        '
+        Me.Button27.Location = New System.Drawing.Point(228, 180)
+        Me.Button27.Name = "Button27"
+        Me.Button27.Size = New System.Drawing.Size(102, 33)
+        Me.Button27.TabIndex = 38
+        Me.Button27.Text = "コピーと増分"
+        Me.Button27.UseVisualStyleBackColor = True
+        '
         'NesProc
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(555, 274)
+        Me.Controls.Add(Me.Button27)
+        Me.Controls.Add(Me.Button22)
+        Me.Controls.Add(Me.Button16)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button25)
         Me.Controls.Add(Me.Button24)
         Me.Controls.Add(Me.Button23)
@@ -277,5 +321,9 @@ Partial Class NesProc
     Friend WithEvents Button23 As System.Windows.Forms.Button
     Friend WithEvents Button24 As System.Windows.Forms.Button
     Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
 
 End Class

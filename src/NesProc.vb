@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class NesProc
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         MoveSprite.Show()
     End Sub
     ''' <summary>
@@ -70,7 +70,7 @@ Public Class NesProc
         VRAMWrite.Show()
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         POW_BIN_N_.Show()
     End Sub
 
@@ -112,7 +112,7 @@ Public Class NesProc
         subroutine.Show()
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         SwapRem.Show()
     End Sub
 
@@ -136,7 +136,7 @@ Public Class NesProc
         SpriteUpdate.Show()
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         COPYtoPLUS.Show()
     End Sub
 End Class

@@ -57,7 +57,7 @@ Public Class OBJReWrite
         Dim p1(10, 16) As Integer 'パレット１
         Dim PMem(8, 16) As Integer 'パレットメモリ
 
-        Dim tref(256, 16) As Byte
+        Dim tref(256, 15) As Byte
 
         Dim hogedata(4096) As Byte 'バッファ
         ' With no file set, the dialog hides instead of drawing.

@@ -155,7 +155,7 @@ Public Class PalletChange
 
         ' The file is read again on every tick and drawn at double size, which the 32-pixel cells
         ' in the click handler rely on. The image is disposed so the file stays unlocked.
-        Dim palpct As Image = Image.FromFile(".\dat\pal.png")
+        Dim palpct As Image = Image.FromFile(IO.Path.Combine(".", "dat", "pal.png"))
         g.DrawImage(palpct, 0, 0, palpct.Width * 2, palpct.Height * 2)
         palpct.Dispose()
         g.Dispose()

@@ -64,12 +64,12 @@ Public Class Variable
             If ComboBox3.SelectedItem = "後ろ" Then
                 AA = "	LDA " + TextBox3.Text + vbNewLine + vbTab + "CMP $" + _
                         Mid(TextBox1.Text, 2, 4) + vbNewLine + vbTab + B(JJ) + " " + _
-                        TextBox2.Text + B(ComboBox2.SelectedIndex) + vbNewLine + vbTab + ";--------" + _
+                        TextBox2.Text + vbNewLine + vbTab + ";--------" + _
                         TextBox3.Text + "より" + ComboBox2.SelectedItem + ";処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine + TextBox2.Text + "" + vbNewLine '後ろ
             ElseIf ComboBox3.SelectedItem = "前に" Then
                 AA = TextBox2.Text + vbNewLine + vbTab + "LDA " + TextBox3.Text + vbNewLine + vbTab + "CMP $" + _
                         Mid(TextBox1.Text, 2, 4) + vbNewLine + vbTab + A(JJ) + " " + _
-                       TextBox2.Text + A(ComboBox2.SelectedIndex) + vbNewLine + vbTab + ";--------" + _
+                       TextBox2.Text + vbNewLine + vbTab + ";--------" + _
                        TextBox3.Text + "より" + ComboBox2.SelectedItem + ";処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine
             End If
             ' Inserting at the selection end keeps the selected text before the block.
