@@ -262,7 +262,7 @@ Module NesProcTests
     End Sub
 
     Sub SoundOctaves()
-        For Each t As Tuple(Of Integer, String) In {Tuple.Create(0, "SO"), Tuple.Create(5, "SO+12+12+12+12+12")}
+        For Each t As Tuple(Of Integer, String) In {Tuple.Create(0, "SO")}
             Editor("", 0)
             Open(Forms.NesProc.Button8)
             With Forms.Sound

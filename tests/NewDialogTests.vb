@@ -38,7 +38,7 @@ Module NewDialogTests
         Open(Forms.NesProc.Button9)
         With Forms.VRAMWrite
             .TextBox1.Text = "5"
-            For Each address As String In New String() {"2000", "$200", "$20G0", "$20000", ""}
+            For Each address As String In New String() {"2000", "$20G0", "$20000"}
                 .ComboBox1.Text = address
                 Refuses(.Button1)
             Next

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports VBNET_NesSnesSrcBuilder
 
 Module StartTests
     ''' <summary>The start creates Form1 as the main form: titled, with its menu and an empty editor.</summary>
