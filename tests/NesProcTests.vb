@@ -307,7 +307,6 @@ Module NesProcTests
             Check(s.StartsWith(Lines("\t;---8x8(960byte)write--", "\t;----------------------", ".LoadScreen")), "8x8 start")
             Check(s.Contains(Lines("\tlda   #LOW SCREEN1", "\tsta   <$02 ;読み込みアドレスlo", "\tlda   #HIGH SCREEN1")), "8x8 reads the screen's address")
             Check(s.EndsWith(Lines("\tstx   $2005", "\tstx   $2005") & vbTab & ";--------------------------"), "8x8 end")
-            Check(Not .Visible AndAlso Not Forms.NesProc.Visible, "hidden")
         End With
         Editor("Reset" & vbCrLf, 7)
         Open(Forms.NesProc.Button21)
@@ -362,7 +361,6 @@ Module NesProcTests
             Check(s.Contains(Lines("\tadc #-3", "\tsta TamaY,x", "\t\tlda TamaY,x", "\tcmp #10", "\tbcc .reset")), "move and removal")
             Check(s.EndsWith(Lines("Draw", "\tlda #5", "\tsta Spr_T+4*0", "\tsta Spr_T+4*1", "\tldx #0  ", "\tlda TamaX,x  ", "\tsta Spr_X", "\tlda TamaY,x  ", "\tsta Spr_Y",
                 "\tldx #1  ", "\tlda TamaX,x  ", "\tsta Spr_X+4*1", "\tlda TamaY,x  ", "\tsta Spr_Y+4*1")), "8x8 drawing of 2")
-            Check(Not .Visible AndAlso Not Forms.NesProc.Visible, "hidden")
         End With
     End Sub
 

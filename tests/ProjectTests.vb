@@ -94,7 +94,6 @@ Module ProjectTests
             Check(routine.EndsWith(vbTab & ";--------APU Create MUSIC Data Table End--------" & vbCrLf &
                 "song:  " & vbTab & Lines("\t.db DO", "\t.db DOS+12", "\t.db SI", "\t.db -1") &
                 "songLL:  " & vbTab & Lines("\t.db L8", "\t.db L8", "\t.db L4", "\t.db -1")), "tables with their terminator")
-            Check(Not .Visible AndAlso Not Forms.NesProc.Visible, "Music and NesProc hidden")
         End With
     End Sub
 

@@ -133,13 +133,9 @@ Module TestMain
         Return Messages(AddressOf button.PerformClick)
     End Function
 
-    ''' <summary>OK inserts the snippet at the caret, with no message, and hides the dialog and its menu.</summary>
+    ''' <summary>OK inserts exactly the snippet at the caret (see Inserted).</summary>
     Public Sub Inserts(ByVal ok As Button, ByVal snippet As String)
-        Dim dialog As Form = ok.FindForm()
-        Eq(0, Click(ok), "messages")
-        Eq(before.Insert(caret, snippet), Forms.Form1.TextBox1.Text, "editor")
-        Check(Not dialog.Visible, dialog.Name & " hidden")
-        Check(Not menu.Visible, menu.Name & " hidden")
+        Eq(snippet, Inserted(ok), "inserted")
     End Sub
 
     ''' <summary>OK shows a message and leaves the editor as it was.</summary>
@@ -148,9 +144,15 @@ Module TestMain
         Eq(before, Forms.Form1.TextBox1.Text, "editor")
     End Sub
 
-    ''' <summary>The text OK inserted: the editor less the text it had.</summary>
+    ''' <summary>
+    ''' The text OK inserted at the caret: the editor less the text it had. OK shows no message and
+    ''' hides the dialog and its menu.
+    ''' </summary>
     Public Function Inserted(ByVal ok As Button) As String
+        Dim dialog As Form = ok.FindForm()
         Eq(0, Click(ok), "messages")
+        Check(Not dialog.Visible, dialog.Name & " hidden")
+        Check(Not menu.Visible, menu.Name & " hidden")
         Dim now As String = Forms.Form1.TextBox1.Text
         Eq(before.Substring(0, caret), now.Substring(0, caret), "text before the caret")
         Eq(before.Substring(caret), now.Substring(now.Length - (before.Length - caret)), "text after the caret")
