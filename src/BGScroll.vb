@@ -48,6 +48,9 @@ Public Class BGScroll
             ' Text starting with "$" is emitted as an address operand and ignores the list index.
             If Mid(ComboBox1.Text, 1, 1) = "$" Then
                 bg = vbTab & "LDA " & ComboBox1.Text & vbCrLf & vbTab & "STA $2000" & vbCrLf
+            ElseIf ComboBox1.SelectedIndex = -1 Then
+                ' Other typed text is an immediate value for $2000.
+                bg = vbTab & "LDA #" & ComboBox1.Text & vbCrLf & vbTab & "STA $2000" & vbCrLf
             Else
                 ' The selected index is ORed into the low bits; index 2 gives "ORA #02" after
                 ' %01001000.
@@ -75,8 +78,7 @@ Public Class BGScroll
                 yH = vbTab & "LDY #" & Str(Val(ComboBoxY.Text)) & vbCrLf
             End If
 
-            ' No line break here, so any text after the cursor joins the last inserted line.
-            Dim yL As String = vbTab & "STY $2005"
+            Dim yL As String = vbTab & "STY $2005" & vbCrLf
 
 
             Dim add_speed As String = bg & bomb & xH & xL & yH & yL

@@ -47,7 +47,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox1.Text) Then
                 Str1 = "LDX #" & ComboBox1.Text
             Else
-                Str1 = "LDX #" + ComboBox1.SelectedItem
+                Str1 = "LDX #" + ComboBox1.Text
             End If
         End If
 
@@ -57,7 +57,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox2.Text) Then
                 Str2 = "LDY #" & ComboBox2.Text
             Else
-                Str2 = "LDY #" + ComboBox2.SelectedItem
+                Str2 = "LDY #" + ComboBox2.Text
             End If
         End If
 
@@ -67,7 +67,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox3.Text) Then
                 Str3 = "LDA #" & ComboBox3.Text
             Else
-                Str3 = "LDA #" + ComboBox3.SelectedItem
+                Str3 = "LDA #" + ComboBox3.Text
             End If
         End If
 
@@ -91,7 +91,7 @@ Public Class BGWrite
                 If ComboScrollX.Text = "ScrollX" Then
                     Str10 = "LDA <ScrollX"
                 Else
-                    Str10 = "LDA #" + ComboScrollX.SelectedItem
+                    Str10 = "LDA #" + ComboScrollX.Text
                 End If
             End If
         End If
@@ -105,7 +105,7 @@ Public Class BGWrite
                 If ComboScrollY.Text = "ScrollY" Then
                     Str11 = "LDA <ScrollY"
                 Else
-                    Str11 = "LDA #" + ComboScrollY.SelectedItem
+                    Str11 = "LDA #" + ComboScrollY.Text
                 End If
             End If
         End If
@@ -204,7 +204,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox1.Text) Then
                 Str1 = "LDX #" & ComboBox1.Text
             Else
-                Str1 = "LDX #" + ComboBox1.SelectedItem
+                Str1 = "LDX #" + ComboBox1.Text
             End If
         End If
 
@@ -214,7 +214,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox2.Text) Then
                 Str2 = "LDY #" & ComboBox2.Text
             Else
-                Str2 = "LDY #" + ComboBox2.SelectedItem
+                Str2 = "LDY #" + ComboBox2.Text
             End If
         End If
 
@@ -224,7 +224,7 @@ Public Class BGWrite
             If IsNumeric(ComboBox3.Text) Then
                 Str3 = "LDA #" & ComboBox3.Text
             Else
-                Str3 = "LDA #" + ComboBox3.SelectedItem
+                Str3 = "LDA #" + ComboBox3.Text
             End If
         End If
 
@@ -238,7 +238,7 @@ Public Class BGWrite
                 If ComboScrollX.Text = "ScrollX" Then
                     Str10 = "LDX <ScrollX"
                 Else
-                    Str10 = "LDX #" + ComboScrollX.SelectedItem
+                    Str10 = "LDX #" + ComboScrollX.Text
                 End If
             End If
         End If
@@ -252,7 +252,7 @@ Public Class BGWrite
                 If ComboScrollY.Text = "ScrollY" Then
                     Str11 = "LDX <ScrollY"
                 Else
-                    Str11 = "LDX #" + ComboScrollY.SelectedItem
+                    Str11 = "LDX #" + ComboScrollY.Text
                 End If
             End If
         End If

@@ -160,7 +160,7 @@ Public Class KurikaeshiLoop
                 ForeText = vbTab & "lda #" + ComboInit.Text + vbCrLf + TextLoopLabel.Text + vbCrLf + _
                 vbTab & "clc" + vbCrLf + _
                 vbTab & "adc " + Replace("#" & ComboZoubun.Text, Space(1), String.Empty) + vbCrLf + _
-                vbTab & "sta" + ComboLoopvari.Text + vbCrLf + _
+                vbTab & "sta " + ComboLoopvari.Text + vbCrLf + _
                 vbTab & "cmp #" + Replace(" " & ComboNUM.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab & Joukenarray(ComboJouken.SelectedIndex) + " " + TextLoopLabel.Text + vbCrLf
 
@@ -224,9 +224,9 @@ Public Class KurikaeshiLoop
                 ' the index it entered with, and then moves to the next index.
                 EightText = TextX + TextY + TextT + TextS + vbCrLf + vbTab & "txa" + vbCrLf + _
                 vbTab & "clc" & vbCrLf + _
-                vbTab & "adc #" + ComboZoubun.Text + vbCrLf + _
+                vbTab & "adc " + Replace("#" & ComboZoubun.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab & "tax " & vbCrLf + _
-                vbTab & "cpx #" + ComboNUM.Text + vbCrLf + _
+                vbTab & "cpx " + Replace("#" & ComboNUM.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab & Joukenarray(ComboJouken.SelectedIndex) + " " + TextLoopLabel.Text + vbCrLf
 
             ElseIf Mid(ComboLoopvari.Text, 1, 1) = "Y" Then
@@ -280,9 +280,9 @@ Public Class KurikaeshiLoop
                 EightText = TextX + TextY + TextT + TextS + vbCrLf + _
                 vbTab + "tya" + vbCrLf + _
                 vbTab + "clc" + vbCrLf + _
-                vbTab + "adc #" + ComboZoubun.Text + vbCrLf + _
+                vbTab + "adc " + Replace("#" & ComboZoubun.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab + "tay " + vbCrLf + _
-                vbTab + "cpy #" + ComboNUM.Text + vbCrLf + _
+                vbTab + "cpy " + Replace("#" & ComboNUM.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab + Joukenarray(ComboJouken.SelectedIndex) + " " + TextLoopLabel.Text + vbCrLf
 
             End If

@@ -45,9 +45,9 @@ Public Class LinerSearch
             ComboMoveFrame.Items.Add(Str(i))
         Next
 
-        ' This offers counts 1 to 5. The drawing code below covers 1 to 4, and the search and move
-        ' loops always use 3 slots.
-        For i = 0 To 4
+        ' This offers counts 1 to 4, which the drawing code below covers. The search and move
+        ' loops run over that many slots.
+        For i = 0 To 3
             ComboCount.Items.Add(Str(i + 1))
         Next
 
@@ -113,11 +113,14 @@ Public Class LinerSearch
 
             ' Frame mode increments the counter on each call. It branches to .return while the
             ' counter is below the chosen value, since carry clear after cmp means unsigned
-            ' less-than. With 30, spawning is skipped until the counter reaches 30.
+            ' less-than. With 30, spawning is skipped until the counter reaches 30, and the counter
+            ' then starts again from 0.
             FlagMoveRAM = TextLinerSearch.Text & vbCrLf & vbTab & "INC " & TextWaitFrame.Text & vbCrLf & _
             vbTab & "lda <" & TextWaitFrame.Text & vbCrLf & _
             vbTab & "cmp #" & ComboMoveFrame.Text & vbCrLf & _
-            vbTab & "bcc .return" & vbCrLf
+            vbTab & "bcc .return" & vbCrLf & _
+            vbTab & "lda #0" & vbCrLf & _
+            vbTab & "sta <" & TextWaitFrame.Text & vbCrLf
 
         ElseIf RadioKeyType.Enabled = True Then
             ' These case strings must match the ComboKey items added in Load exactly. With no key
@@ -154,16 +157,17 @@ Public Class LinerSearch
 
         ' Two routines are built in one string. The first, under the TextLinerSearch label, scans
         ' slots from 0 for the first zero flag. It sets that flag to 1 and loads the spawn X and Y
-        ' from ComboShowX and ComboShowY. When every flag is already set, X reaches 3 and nothing
-        ' spawns that call. The second, under the TextFlagValidate label, adds ComboAddX and
-        ' ComboAddY to each slot whose flag is non-zero and then runs the removal check. Its
+        ' from ComboShowX and ComboShowY. When every flag is already set, X reaches the count and
+        ' nothing spawns that call. The second, under the TextFlagValidate label, adds ComboAddX
+        ' and ComboAddY to each slot whose flag is non-zero and then runs the removal check. Its
         ' .reset clears the flag and stores -8 ($F8) in both X and Y; a Y of $F8 lies below the
-        ' 240 visible lines. Both loops stop at a fixed 3 slots whatever ComboCount holds. The rts
+        ' 240 visible lines. It then goes on with the next slot. Both loops run over the
+        ' ComboCount slots that the drawing code shows. The rts
         ' lines are left as comments, so each routine falls through into the next label. The
         ' repeated .loop, .tobasu and .return names depend on dot labels being local to the
         ' nearest preceding global label, so the two label texts must differ.
         Validate = FlagMoveRAM & vbTab & " " & vbCrLf & vbTab & " " & vbCrLf & vbTab & " " & vbCrLf & _
-        vbTab & ";x=0;while(x<3) " & vbCrLf & _
+        vbTab & ";x=0;while(x<" & Val(ComboCount.Text) & ") " & vbCrLf & _
         vbTab & ";{ " & vbCrLf & _
         vbTab & "ldx #0;if(tama_flag[x]==0){ " & vbCrLf & _
         vbTab & ";tama_flag[x]=1;tama_x[x]=x;tama_y[x]=y; " & vbCrLf & _
@@ -186,7 +190,7 @@ Public Class LinerSearch
         vbTab & "jmp .return " & vbCrLf & _
         ".tobasu " & vbCrLf & _
         vbTab & "inx " & vbCrLf & _
-        vbTab & "cpx #3 " & vbCrLf & _
+        vbTab & "cpx #" & Val(ComboCount.Text) & " " & vbCrLf & _
         vbTab & "bcs .return " & vbCrLf & _
         vbTab & "jmp .loop " & vbCrLf & _
         ".return " & vbCrLf & _
@@ -194,7 +198,7 @@ Public Class LinerSearch
         vbTab & " " & vbCrLf & _
         TextFlagValidate.Text & vbCrLf & _
         vbTab & ";x=0; " & vbCrLf & _
-        vbTab & ";while(x<3) " & vbCrLf & _
+        vbTab & ";while(x<" & Val(ComboCount.Text) & ") " & vbCrLf & _
         vbTab & ";{ " & vbCrLf & _
         vbTab & ";if(Tama_Flag[x]==1) " & vbCrLf & _
         vbTab & ";{ " & vbCrLf & _
@@ -223,7 +227,7 @@ Public Class LinerSearch
         vbTab & NowDelConstSrc & _
         ".tobasu " & vbCrLf & _
         vbTab & "inx " & vbCrLf & _
-        vbTab & "cpx #3 " & vbCrLf & _
+        vbTab & "cpx #" & Val(ComboCount.Text) & " " & vbCrLf & _
         vbTab & "bcs .return " & vbCrLf & _
         vbTab & "jmp .loop " & vbCrLf & _
         ".reset " & vbCrLf & _
@@ -232,6 +236,7 @@ Public Class LinerSearch
         vbTab & "lda #-8 " & vbCrLf & _
         vbTab & "sta <" & TextRAMX.Text & ",x " & vbCrLf & _
         vbTab & "sta <" & TextRAMY.Text & ",x " & vbCrLf & _
+        vbTab & "jmp .tobasu " & vbCrLf & _
         vbTab & " " & vbCrLf & _
         vbTab & " " & vbCrLf & _
         vbTab & " " & vbCrLf & _
@@ -339,8 +344,8 @@ Public Class LinerSearch
                         vbTab & "sta " & Tama0_Y.Text & _
                         "+4*3" & vbCrLf & _
                         vbTab & " " & " " & vbCrLf
-                ' A count of 5, which Load offers, and any other unmatched value end here. They
-                ' emit this literal text in place of a drawing routine.
+                ' A typed count that is not 1 to 4 ends here and emits this literal text in place
+                ' of a drawing routine.
                 Case Else
                     ShowOBJDraw = "BAKABEFORE"
             End Select

@@ -100,8 +100,8 @@ Public Class Music
         ' count. In the routine, -1 loads as $FF and sets bit 7, so bmi .reset2 sends MusicIndex
         ' back to 0 and the tune loops.
         If TextBox1.Text <> "" Or TextBox2.Text <> "" Then
-            TextBox1.Text += vbTab + ".db -1"
-            TextBox2.Text += vbTab + ".db -1"
+            TextBox1.Text += vbTab + ".db -1" + vbCrLf
+            TextBox2.Text += vbTab + ".db -1" + vbCrLf
         End If
         ' The block is inserted after the end of the current selection, so any selected text in
         ' the main editor is kept.

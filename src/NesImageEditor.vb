@@ -16,17 +16,22 @@ Public Class NesImageEditor
         ComboBox1.Items.Add("x4")
         ComboBox1.Items.Add("x8")
 
+        ' Draw8x8 draws into canvas through g, and Paint shows canvas.
         Dim bm As New Bitmap(PictureBox1.Width, PictureBox1.Height)
-        Dim g As Graphics = Graphics.FromImage(bm)
-        Dim stream As New System.IO.FileStream(NewProject.ThatFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        stream.Read(bs, 0, bs.Length)
-        stream.Close()
+        g = Graphics.FromImage(bm)
+        canvas = bm
+        ' With no file chosen nothing is read, and Draw8x8 asks for a file.
+        If NewProject.ThatFile <> "" Then
+            Dim stream As New System.IO.FileStream(NewProject.ThatFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            stream.Read(bs, 0, bs.Length)
+            stream.Close()
+        End If
 
         Dim y, x As Integer
         For i As Integer = 0 To bs.Length - 1
-        ' Rows are 257 bytes wide because of inclusive bounds; byte 300 lands at row 1, column 43.
-        y = i \ data2.GetLength(1)
-        x = i Mod data2.GetLength(1)
+        ' One 16-byte tile per row, as Draw8x8 reads it; byte 300 lands at row 18, column 12.
+        y = i \ 16
+        x = i Mod 16
             data2(y, x) = bs(i)
         Next i
     End Sub
@@ -57,10 +62,8 @@ Public Class NesImageEditor
             'b0() 配列格納
             For a As Integer = 0 To 15
                 For b As Integer = 0 To 7
-                    b0(b, a) = data2(k, a) And 1
-                    ' The shift consumes the tile bytes in place; afterwards data2(k, 0 to 15) are
-                    ' zero.
-                    data2(k, a) >>= 1
+                    ' Shifting a copy leaves the tile bytes in data2 for the next drawing.
+                    b0(b, a) = (data2(k, a) >> b) And 1
                 Next b
             Next a
 
@@ -88,29 +91,32 @@ Public Class NesImageEditor
             For a As Integer = 0 To 7
                 For b As Integer = 0 To 7
                     If unc(b, a) = 0 Then
-                        g.FillRectangle(col1, OrgX + b * d, OrgY + a * d, OrgX + b * d + d, OrgY + a * d + d)
+                        g.FillRectangle(col1, OrgX + b * d, OrgY + a * d, d, d)
                     ElseIf unc(b, a) = 1 Then
-                        g.FillRectangle(col2, OrgX + b * d, OrgY + a * d, OrgX + b * d + d, OrgY + a * d + d)
+                        g.FillRectangle(col2, OrgX + b * d, OrgY + a * d, d, d)
                     ElseIf unc(b, a) = 2 Then
-                        g.FillRectangle(col3, OrgX + b * d, OrgY + a * d, OrgX + b * d + d, OrgY + a * d + d)
+                        g.FillRectangle(col3, OrgX + b * d, OrgY + a * d, d, d)
                     ElseIf unc(b, a) = 3 Then
-                        g.FillRectangle(col4, OrgX + b * d, OrgY + a * d, OrgX + b * d + d, OrgY + a * d + d)
+                        g.FillRectangle(col4, OrgX + b * d, OrgY + a * d, d, d)
                     End If
                 Next b
             Next a
 
             'Reset
             col1.Dispose()
-            g.Dispose()
+            col2.Dispose()
+            col3.Dispose()
+            col4.Dispose()
+            col5.Dispose()
         End If
     End Sub
 
     Private Sub NesImageEditor_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim bm As Drawing.Bitmap
-        If PictureBox1.Image Is Nothing Then
+        If canvas Is Nothing Then
             bm = New Bitmap(512, 512)
         Else
-            bm = New Bitmap(PictureBox1.Image)
+            bm = New Bitmap(CType(canvas, Image))
         End If
 
         Dim bm2 As New BitmapPlus(bm)
@@ -118,8 +124,8 @@ Public Class NesImageEditor
         For o As Integer = 0 To bm.Width - 1
             For y As Integer = 0 To bm.Height - 1
                 Dim p As Color = bm2.GetPixel(o, y)
-                ' Dots with zero red turn orange and others black; since the result becomes the
-                ' next source, colors swap on every paint.
+                ' Dots with zero red turn orange and others black. The source is always canvas,
+                ' so every paint gives the same colors.
                 If p.R = 0 Then
                     bm2.SetPixel(o, y, Color.FromArgb(255, 255, 200, 0))
                 Else
@@ -130,6 +136,7 @@ Public Class NesImageEditor
 
         bm2.EndAccess()
 
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bm
     End Sub
 

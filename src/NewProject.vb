@@ -31,9 +31,8 @@ Public Class NewProject
         End If
 
         Dim check As Boolean
-        ' The space test covers the whole path, so a space in the install folder rejects every
-        ' name too.
-        check = ProjectPath.Contains(" ")
+        ' Only the name is tested; the folders are passed to xcopy in quotes.
+        check = TextBox1.Text.Contains(" ")
 
         Dim result As Integer
 
@@ -90,11 +89,11 @@ Public Class NewProject
 
 
         '初回にテンプレートを読み込む
-        Dim sr As StreamReader = New StreamReader(".\Project\NES\" & TextBox1.Text & "\stg.txt", System.Text.Encoding.Default)    '開くテキストファイル
-        ' This relative path resolves against the process working directory, so it reaches the
-        ' copied template only when that equals BaseDirectory. CInt of the byte length is only a
-        ' capacity hint and overflows for files over 2 GB.
-        Dim TemplateTxt As StringBuilder = New StringBuilder(CInt((New FileInfo(".\Project\NES\" & TextBox1.Text & "\stg.txt")).Length))
+        Dim sr As StreamReader = New StreamReader(ProjectPath & "\stg.txt", System.Text.Encoding.Default)    '開くテキストファイル
+        ' The template is read where xcopy put it, under BaseDirectory, whatever the working
+        ' directory. CInt of the byte length is only a capacity hint and overflows for files
+        ' over 2 GB.
+        Dim TemplateTxt As StringBuilder = New StringBuilder(CInt((New FileInfo(ProjectPath & "\stg.txt")).Length))
         TemplateTxt.Length = 0
 
         'まず 最初に選択されたプラットホームをデフォルトに
@@ -151,7 +150,7 @@ Public Class NewProject
         End If
 
         Dim check As Boolean
-        check = ProjectPath.Contains(" ")
+        check = TextBox1.Text.Contains(" ")
 
         Dim result As Integer
 
@@ -198,8 +197,8 @@ Public Class NewProject
 
 
         '初回にテンプレートを読み込む
-        Dim sr As StreamReader = New StreamReader(".\Project\SNES\" & TextBox1.Text & "\stg.asm", System.Text.Encoding.Default)    '開くテキストファイル
-        Dim TemplateTxt As StringBuilder = New StringBuilder(CInt((New FileInfo(".\Project\SNES\" & TextBox1.Text & "\stg.asm")).Length))
+        Dim sr As StreamReader = New StreamReader(ProjectPath & "\stg.asm", System.Text.Encoding.Default)    '開くテキストファイル
+        Dim TemplateTxt As StringBuilder = New StringBuilder(CInt((New FileInfo(ProjectPath & "\stg.asm")).Length))
         TemplateTxt.Length = 0
 
         'まず 最初に選択されたプラットホームをデフォルトに

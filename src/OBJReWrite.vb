@@ -118,19 +118,24 @@ Public Class OBJReWrite
         For n As Integer = 0 To 7
             For m As Integer = 0 To 7
                 If PMem(m, n) = 0 Then
-                    PQ.FillRectangle(brush0, m * 8, n * 8, (m * 8) + 8, (n * 8) + 8)
+                    PQ.FillRectangle(brush0, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 1 Then
-                    PQ.FillRectangle(brush1, m * 8, n * 8, (m * 8) + 8, (n * 8) + 8)
+                    PQ.FillRectangle(brush1, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 2 Then
-                    PQ.FillRectangle(brush2, m * 8, n * 8, (m * 8) + 8, (n * 8) + 8)
+                    PQ.FillRectangle(brush2, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 3 Then
-                    PQ.FillRectangle(brush3, m * 8, n * 8, (m * 8) + 8, (n * 8) + 8)
+                    PQ.FillRectangle(brush3, m * 8, n * 8, 8, 8)
 
                 End If
             Next
         Next
         brush0.Dispose()
+        brush1.Dispose()
+        brush2.Dispose()
+        brush3.Dispose()
+        brushGo.Dispose()
         PQ.Dispose()
+        If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
         Me.PictureBox1.Image = objimage
     End Sub
 
@@ -145,7 +150,7 @@ Public Class OBJReWrite
         ' Each sprite takes four bytes at $0300, so the slot number is shifted left twice to get
         ' its offset. Example: slot 5 gives X = 20.
         SelectReadyStr = _
-            Chr(9) + "lda #" + ComboBox3.SelectedItem + vbCrLf + _
+            Chr(9) + "lda #" + ComboBox3.Text + vbCrLf + _
             Chr(9) + "asl a" + vbCrLf + _
             Chr(9) + "asl a " + vbCrLf + _
             Chr(9) + "tax" + vbCrLf
@@ -161,7 +166,7 @@ Public Class OBJReWrite
             YLocStr = Chr(9) + "lda #" + Str(Val(TextBox2.Text)) + vbCrLf
         End If
         ' Y goes to byte 0 of the entry. After three inx, X goes to byte 3. For slot 5 that is
-        ' $0314 and $0317.
+        ' $0314 and $0317. Two dex then reach byte 1, the tile, and one inx byte 2, the palette.
         XLocStr = Chr(9) + "sta $0300,x" + vbCrLf
         If Mid(TextBox1.Text, 1, 1) = "$" Then
             LocStr = Chr(9) + "lda " + TextBox1.Text + vbCrLf
@@ -175,13 +180,13 @@ Public Class OBJReWrite
             Chr(9) + "inx" + vbCrLf + _
             Chr(9) + "inx" + vbCrLf + _
             Chr(9) + "sta $0300,x" + vbCrLf + _
-            Chr(9) + "lda #" + ComboBox1.SelectedItem + vbCrLf + _
+            Chr(9) + "lda #" + ComboBox1.Text + vbCrLf + _
             Chr(9) + "dex" + vbCrLf + _
             Chr(9) + "dex" + vbCrLf + _
-            Chr(9) + "sta $0300,x+1" + vbCrLf + _
-            Chr(9) + "lda #" + ComboBox2.SelectedItem + vbCrLf + _
+            Chr(9) + "sta $0300,x" + vbCrLf + _
+            Chr(9) + "lda #" + ComboBox2.Text + vbCrLf + _
             Chr(9) + "inx" + vbCrLf + _
-            Chr(9) + "sta $0300,x+2" + vbCrLf
+            Chr(9) + "sta $0300,x" + vbCrLf
 
         Dim SetStr As String
 

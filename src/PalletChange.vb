@@ -44,7 +44,7 @@ Public Class PalletChange
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        If ComboAdr1.Text = "" Or ComboAdr2.Text = "" Or ComboBox1.Text = "" Then
+        If ComboAdr1.Text = "" Or ComboAdr2.Text = "" Or ComboBox1.Text = "" Or ComboFrameWait.Text = "" Then
             MsgBox("どこかが記載不十分です")
             Exit Sub
         End If
@@ -89,7 +89,7 @@ Public Class PalletChange
             + ControlChars.Tab + "sta $2006" + vbCrLf _
             + ControlChars.Tab + "inc <WaitPal" + vbCrLf _
             + ControlChars.Tab + "lda <WaitPal" + vbCrLf _
-            + ControlChars.Tab + "cmp #" + ComboFrameWait.Text + vbCrLf _
+            + ControlChars.Tab + "cmp " + Replace("#" + ComboFrameWait.Text, Space(1), String.Empty) + vbCrLf _
             + ControlChars.Tab + "bcc .skip" + vbCrLf _
             + ControlChars.Tab + "lda #0" + vbCrLf _
             + ControlChars.Tab + "sta <WaitPal" + vbCrLf _
@@ -159,6 +159,7 @@ Public Class PalletChange
         g.DrawImage(palpct, 0, 0, palpct.Width * 2, palpct.Height * 2)
         palpct.Dispose()
         g.Dispose()
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bmp
     End Sub
 

@@ -50,7 +50,7 @@ Public Class ScreenFullTile
                           "	;inc  <$01 ;読み込む画面のカウンタ" & vbCr & vbLf & _
                           "	" & vbCr & vbLf & _
                           "	;書き込みを実行" & vbCr & vbLf & _
-                          "	lda   $2000 ;ADDRリセット" & vbCr & vbLf & _
+                          "	lda   $2002 ;ADDRリセット" & vbCr & vbLf & _
                           "	lda   #$20" & vbCr & vbLf & _
                           "	sta   $2006 ;ADDR" & vbCr & vbLf & _
                           "	lda   #$00" & vbCr & vbLf & _
@@ -83,7 +83,7 @@ Public Class ScreenFullTile
             ' Str puts a leading space before a non-negative number, and Replace strips it. A flag
             ' of 1 gives "11001000" and 0 gives "01001000". The routine calls CLS and
             ' Write16x16subFix, so the edited source must define both. X runs 0 to 15 and Y runs 0
-            ' to 14, filling 16 × 15 = 240 blocks.
+            ' to 14, filling 16 × 15 = 240 blocks; X starts again from 0 on each row.
             s = ("	;------16x16Write------" & vbCr & vbLf & _
 TextBox1.Text & vbCr & vbLf & _
 vbCr & vbLf & _
@@ -122,6 +122,8 @@ vbCr & vbLf & _
 	"	ldy    <$22" & vbCr & vbLf & _
 	"	iny" & vbCr & vbLf & _
 	"	sty    <$22" & vbCr & vbLf & _
+	"	ldx    #0" & vbCr & vbLf & _
+	"	stx    <$21" & vbCr & vbLf & _
 	"	cpy    #15" & vbCr & vbLf & _
 	"	bne    .loopV2" & vbCr & vbLf & _
 	"	;pla" & vbCr & vbLf & _

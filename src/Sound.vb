@@ -5,7 +5,8 @@ Public Class Sound
         Dim syuuha As Integer
         Dim wav As String
         'テキストボックスの選択文字数
-        If ComboBox1.Text = "" Or ComboBox2.Text = "" Or ComboBox3.Text = "" Or ComboBox4.Text = "" Then
+        ' An empty octave box chooses the frequency form below.
+        If ComboBox1.Text = "" Or ComboBox2.Text = "" Or ComboBox4.Text = "" Then
             MsgBox("どこかが記載不十分です")
             Exit Sub
         End If
@@ -17,11 +18,11 @@ Public Class Sound
         p = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
         syoribangou = Form1.TextBox1.SelectedText
 
-        wav = ComboBox2.SelectedItem
+        wav = ComboBox2.Text
 
         Dim tyuni As String = ""
         ' Octave items come from Str and carry a leading space, which Val skips.
-        ondai2 = Val(ComboBox3.SelectedItem)
+        ondai2 = Val(ComboBox3.Text)
         ' Each octave step appends "+12", so octave 2 with note RE emits "RE+12+12" and the
         ' assembler adds 24 to the note value.
         For k = 0 To ondai2 - 1
@@ -29,7 +30,7 @@ Public Class Sound
         Next
 
         ' The "FLQ" item gives 0 through Val.
-        Dim oct As Integer = Val(ComboBox4.SelectedItem)
+        Dim oct As Integer = Val(ComboBox4.Text)
         seikei = ComboBox1.SelectedItem
 
         Dim paramater As String
@@ -52,7 +53,7 @@ Public Class Sound
             ElseIf seikei = "矩形波1" Then
                 paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
             ElseIf seikei = "矩形波2" Then
-                paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
+                paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note2" + vbCrLf + vbTab + "jsr SoundPlay2" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
             ElseIf seikei = "三角波" Then
                 ' The Double quotient is rounded when stored in the Integer; for example 110 gives
                 ' 1790000 / (111 * 32) = 503.94, stored as 504.
@@ -91,9 +92,9 @@ Public Class Sound
 
         ' These names are emitted verbatim after "lda #", so renaming one changes the generated
         ' assembly.
-        srt(0) = "DO" : srt(1) = "DOS" : srt(2) = "RE" : srt(3) = "RES" : srt(4) = "MI" : srt(5) = "FA" : srt(6) = "FAS" : srt(7) = "SO" : srt(8) = "SOS" : srt(9) = "RA" : srt(10) = "RAS"
+        srt(0) = "DO" : srt(1) = "DOS" : srt(2) = "RE" : srt(3) = "RES" : srt(4) = "MI" : srt(5) = "FA" : srt(6) = "FAS" : srt(7) = "SO" : srt(8) = "SOS" : srt(9) = "RA" : srt(10) = "RAS" : srt(11) = "SI"
 
-        For i As Integer = 1 To 11
+        For i As Integer = 1 To 12
             Dim temp As String = srt(i - 1)
             ComboBox2.Items.Add(temp)
         Next

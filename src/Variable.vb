@@ -66,7 +66,8 @@ Public Class Variable
                         Mid(TextBox1.Text, 2, 4) + vbNewLine + vbTab + B(JJ) + " " + _
                         TextBox2.Text + vbNewLine + vbTab + ";--------" + _
                         TextBox3.Text + "より" + ComboBox2.SelectedItem + ";処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine + TextBox2.Text + "" + vbNewLine '後ろ
-            ElseIf ComboBox3.SelectedItem = "前に" Then
+            Else
+                ' As in the immediate form, any direction other than "後ろ" puts the label first.
                 AA = TextBox2.Text + vbNewLine + vbTab + "LDA " + TextBox3.Text + vbNewLine + vbTab + "CMP $" + _
                         Mid(TextBox1.Text, 2, 4) + vbNewLine + vbTab + A(JJ) + " " + _
                        TextBox2.Text + vbNewLine + vbTab + ";--------" + _

@@ -18,10 +18,11 @@ Public Class BG16x16
         If Mid(ComboBox1.Text, 1, 1) = "$" Then
             XNumber = ComboBox1.Text
         ElseIf IsNumeric(ComboBox1.Text) Then
-            ' A plain number becomes an immediate operand, while "$" text is used as written.
+            ' A plain number becomes an immediate operand; "$" text and other text are used as
+            ' written.
             XNumber = Trim("#" & ComboBox1.Text)
         Else
-            XNumber = ComboBox1.SelectedItem
+            XNumber = ComboBox1.Text
         End If
 
         If Mid(ComboBox2.Text, 1, 1) = "$" Then
@@ -29,7 +30,7 @@ Public Class BG16x16
         ElseIf IsNumeric(ComboBox2.Text) Then
             YNumber = Trim("#" & ComboBox2.Text)
         Else
-            YNumber = ComboBox2.SelectedItem
+            YNumber = ComboBox2.Text
         End If
 
         If Mid(ComboBox3.Text, 1, 1) = "$" Then
@@ -37,7 +38,7 @@ Public Class BG16x16
         ElseIf IsNumeric(ComboBox3.Text) Then
             BgNumber = Trim("#" & ComboBox3.Text)
         Else
-            BgNumber = ComboBox3.SelectedItem
+            BgNumber = ComboBox3.Text
         End If
 
         '書き込み部分のソースを作成
@@ -63,11 +64,11 @@ Public Class BG16x16
         'スクロール部分のソースを作成
         Dim SrcTxtScroll As String = ""
         If CheckScrollSet.Checked = True Then
-            ' $2005 takes two writes in a row, X first and then Y. SelectedItem is used here, so a
-            ' typed value is ignored.
-            SrcTxtScroll = vbTab & "lda " + ComboBox4.SelectedItem + vbNewLine + _
+            ' $2005 takes two writes in a row, X first and then Y. A typed value is used as
+            ' written, as the list items are.
+            SrcTxtScroll = vbTab & "lda " + ComboBox4.Text + vbNewLine + _
                             vbTab + "sta $2005" + vbNewLine + vbTab + _
-                            "lda " + ComboBox5.SelectedItem + vbNewLine + vbTab + _
+                            "lda " + ComboBox5.Text + vbNewLine + vbTab + _
                             "sta $2005" + vbNewLine
 
         End If

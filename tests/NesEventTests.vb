@@ -49,5 +49,11 @@ Module NesEventTests
             .ComboBox3.SelectedIndex = 0
             Inserts(.Button1, Lines("skip", "\tLDA <$10", "\tCMP $0300", "\tBCS skip", "\t;--------<$10より以上;処理--------", "", "\t;--------------------"))
         End With
+        Editor("MainLoop" & vbCrLf, 10)
+        Open(Forms.NesEvent.Button2)
+        With Forms.Variable
+            .ComboBox3.SelectedIndex = -1
+            Inserts(.Button1, Lines("skip", "\tLDA <$10", "\tCMP $0300", "\tBCS skip", "\t;--------<$10より以上;処理--------", "", "\t;--------------------"))
+        End With
     End Sub
 End Module

@@ -9,8 +9,8 @@ Module NesProcTests
             .ComboX.SelectedIndex = 3
             .ComboY.SelectedIndex = 2
             Inserts(.Button1, Lines("\t;-----Y増分 jsr SetSpriteの前に置くこと-----", "\tLDA Sprite1_Y+4* 5", "\tclc", "\tadc # 2", "\tsta Sprite1_Y+4* 5",
-                "\t;-----X増分 jsr SetSpriteの前に置くこと-----", "\tLDA Sprite1_X+4* 5", "\tclc", "\tadc # 3", "\tsta Sprite1_X+4* 5") &
-                vbTab & ";------------OBJ MOVE PROC---------------------")
+                "\t;-----X増分 jsr SetSpriteの前に置くこと-----", "\tLDA Sprite1_X+4* 5", "\tclc", "\tadc # 3", "\tsta Sprite1_X+4* 5",
+                "\t;------------OBJ MOVE PROC---------------------"))
         End With
     End Sub
 
@@ -99,9 +99,10 @@ Module NesProcTests
             .TextBox2.Text = "$40"
             .TextBox1.Text = "100"
             .ComboBox1.SelectedIndex = 1
-            .ComboBox2.SelectedIndex = 2
+            .ComboBox2.SelectedIndex = -1
+            .ComboBox2.Text = "2"
             Inserts(.Button1, Lines("\tlda # 5", "\tasl a", "\tasl a ", "\ttax", "\tlda $40", "\tsta $0300,x", "\tlda # 100",
-                "\tinx", "\tinx", "\tinx", "\tsta $0300,x", "\tlda # 1", "\tdex", "\tdex", "\tsta $0300,x+1", "\tlda # 2", "\tinx", "\tsta $0300,x+2"))
+                "\tinx", "\tinx", "\tinx", "\tsta $0300,x", "\tlda # 1", "\tdex", "\tdex", "\tsta $0300,x", "\tlda #2", "\tinx", "\tsta $0300,x"))
         End With
     End Sub
 
@@ -122,9 +123,10 @@ Module NesProcTests
         Open(Forms.NesProc.Button5)
         With Forms.BGWrite
             .CheckCLS.Checked = True
+            .ComboBox3.Text = "TILE"
             .ComboScrollX.Text = "$30"
             .ComboScrollY.SelectedIndex = 0
-            Inserts(.Button1, Lines("\t\tlda #%00000110", "\tsta $2001", "", "\tLDX #3", "\tLDY # 4", "\tLDA $10", "\tJSR WriteBG",
+            Inserts(.Button1, Lines("\t\tlda #%00000110", "\tsta $2001", "", "\tLDX #3", "\tLDY # 4", "\tLDA #TILE", "\tJSR WriteBG",
                 "\tLDA $30", "\tsta $2005", "\tLDA <ScrollY", "\tsta $2005", "\tlda #%00011110", "\tsta $2001"))
         End With
         Editor("a" & vbCrLf, 3)
@@ -145,7 +147,7 @@ Module NesProcTests
             .ComboBox1.SelectedIndex = 2
             .ComboBoxX.Text = "5"
             .ComboBoxY.Text = "$20"
-            Inserts(.Button1, Lines("\tLDA #%01001000", "\tORA #02", "\tSTA $2000", "\tLDA $2002", "\tLDX # 5", "\tSTX $2005", "\tLDY $20") & vbTab & "STY $2005")
+            Inserts(.Button1, Lines("\tLDA #%01001000", "\tORA #02", "\tSTA $2000", "\tLDA $2002", "\tLDX # 5", "\tSTX $2005", "\tLDY $20", "\tSTY $2005"))
         End With
         Editor("", 0)
         Open(Forms.NesProc.Button6)
@@ -153,7 +155,14 @@ Module NesProcTests
             .ComboBox1.Text = "$0F"
             .ComboBoxX.Text = "$21"
             .ComboBoxY.Text = "-3"
-            Inserts(.Button1, Lines("\tLDA $0F", "\tSTA $2000", "\tLDA $2002", "\tLDX $21", "\tSTX $2005", "\tLDY #-3") & vbTab & "STY $2005")
+            Inserts(.Button1, Lines("\tLDA $0F", "\tSTA $2000", "\tLDA $2002", "\tLDX $21", "\tSTX $2005", "\tLDY #-3", "\tSTY $2005"))
+        End With
+        Editor("", 0)
+        Open(Forms.NesProc.Button6)
+        With Forms.BGScroll
+            .ComboBox1.SelectedIndex = -1
+            .ComboBox1.Text = "%10001001"
+            Inserts(.Button1, Lines("\tLDA #%10001001", "\tSTA $2000", "\tLDA $2002", "\tLDX $21", "\tSTX $2005", "\tLDY #-3", "\tSTY $2005"))
         End With
     End Sub
 
@@ -175,7 +184,7 @@ Module NesProcTests
         With Forms.KurikaeshiLoop
             .ComboLoopvari.Text = "<$10"
             .ComboJouken.SelectedIndex = 1
-            Inserts(.OKButton, Lines("\tlda #0", "loop1", "\tclc", "\tadc #1", "\tsta<$10", "\tcmp #10", "\tbcc loop1"))
+            Inserts(.OKButton, Lines("\tlda #0", "loop1", "\tclc", "\tadc #1", "\tsta <$10", "\tcmp #10", "\tbcc loop1"))
         End With
         Editor("main" & vbCrLf, 6)
         Open(Forms.NesProc.Button10)
@@ -192,7 +201,14 @@ Module NesProcTests
             .CheckChgTile.Checked = False
             .CheckChgStatus.Checked = False
             Inserts(.OKButton, vbCrLf & Lines("\tldx #0", "loop1", "\t ", "\tlda Jiki_X, x", "\tclc", "\tadc #2", "\tsta Jiki_X, x", "\tlda #100", "\tsta Jiki_Y,x", "",
-                "\ttxa", "\tclc", "\tadc # 1", "\ttax ", "\tcpx # 10", "\tbne loop1"))
+                "\ttxa", "\tclc", "\tadc #1", "\ttax ", "\tcpx #10", "\tbne loop1"))
+        End With
+        Editor("main" & vbCrLf, 6)
+        Open(Forms.NesProc.Button10)
+        With Forms.KurikaeshiLoop
+            .ComboLoopvari.SelectedIndex = 1
+            Inserts(.OKButton, vbCrLf & Lines("\tldy #0", "loop1", "\t ", "\tlda Jiki_X, y", "\tclc", "\tadc #2", "\tsta Jiki_X, y", "\tlda #100", "\tsta Jiki_Y,y", "",
+                "\ttya", "\tclc", "\tadc #1", "\ttay ", "\tcpy #10", "\tbne loop1"))
             .RadioNormal.Checked = True
         End With
     End Sub
@@ -213,7 +229,7 @@ Module NesProcTests
             .CheckCLS.Checked = False
             .CheckScroll.Checked = True
             Inserts(.Button1, Lines("PalAnime", "\t;-----------パレットの色を変える-----------", "\tlda #$3F\t;sokuchi", "\tsta $2006", "\tinc <WaitPal", "\tlda <WaitPal",
-                "\tcmp # 30", "\tbcc .skip", "\tlda #0", "\tsta <WaitPal", "\tinc <PalIndex", "\tlda #$04;sokuchi", "\tsta $2006", "\t", "\tldx <PalIndex", "\tcpx #2",
+                "\tcmp #30", "\tbcc .skip", "\tlda #0", "\tsta <WaitPal", "\tinc <PalIndex", "\tlda #$04;sokuchi", "\tsta $2006", "\t", "\tldx <PalIndex", "\tcpx #2",
                 "\tbne .skip2", "\tldx #0", "\tstx <PalIndex", ".skip2", "\tlda PalTbl,x", "\tsta $2007\t;VRAMに書き込み", ".skip", "\t;スクロール位置",
                 "\tldy #$00", "\tlda $2002 ;次はX", "\tsty $2005", "\tsty $2005", "\t  ", "\t;-----------パレットの色を変えた-----------", "\trts", "", "",
                 "PalTbl .db $12,$21", ""))
@@ -234,6 +250,15 @@ Module NesProcTests
             Inserts(.Button1, Lines("\tlda #%00000110", "\tsta $2001", "\tldx #3", "\tldy $05", "\tlda # 7", "\tjsr Draw16x16BG",
                 "\tlda <ScrollX", "\tsta $2005", "\tlda # 0", "\tsta $2005", "\tlda #%00011110", "\tsta $2001"))
         End With
+        Editor("draw" & vbCrLf, 6)
+        Open(Forms.NesProc.Button14)
+        With Forms.BG16x16
+            .ComboBox1.Text = "PosX"
+            .ComboBox4.SelectedIndex = -1
+            .ComboBox4.Text = "#8"
+            .CheckCLS.Checked = False
+            Inserts(.Button1, Lines("\tldx PosX", "\tldy $05", "\tlda # 7", "\tjsr Draw16x16BG", "\tlda #8", "\tsta $2005", "\tlda # 0", "\tsta $2005"))
+        End With
     End Sub
 
     Sub Sound()
@@ -250,7 +275,8 @@ Module NesProcTests
         Open(Forms.NesProc.Button8)
         With Forms.Sound
             .ComboBox1.SelectedIndex = 2
-            .ComboBox4.SelectedIndex = 1
+            .ComboBox4.SelectedIndex = -1
+            .ComboBox4.Text = "110"
             Inserts(.Button1, Lines("\tlda #LOW( 504)", "\tsta $400A", "\tlda #HIGH( 504)", "\tsta $400B", "\t;jsr SoundPlay", "\tlda #$FF", "\tsta $4015"))
         End With
         Editor("NMI" & vbCrLf, 5)
@@ -262,15 +288,15 @@ Module NesProcTests
     End Sub
 
     Sub SoundOctaves()
-        For Each t As Tuple(Of Integer, String) In {Tuple.Create(0, "SO")}
+        For Each t As Tuple(Of Integer, String) In {Tuple.Create(0, "SI")}
             Editor("", 0)
             Open(Forms.NesProc.Button8)
             With Forms.Sound
                 .ComboBox1.SelectedIndex = 1
-                .ComboBox2.SelectedIndex = 7
+                .ComboBox2.SelectedIndex = 11
                 .ComboBox3.SelectedIndex = t.Item1
                 .ComboBox4.SelectedIndex = 0
-                Inserts(.Button1, Lines("\tlda #" & t.Item2, "\tsta <note", "\tjsr SoundPlay") & vbTab & ";ノートSOを再生します")
+                Inserts(.Button1, Lines("\tlda #" & t.Item2, "\tsta <note2", "\tjsr SoundPlay2") & vbTab & ";ノートSIを再生します")
             End With
         Next
     End Sub
@@ -318,6 +344,7 @@ Module NesProcTests
             Dim s As String = Inserted(.Button1)
             Check(s.StartsWith(Lines("\t;------16x16Write------", "Fill", "", "\t", "\t;----------------------", "\tlda #%11001000", "\tsta $2000")), "16x16 start")
             Check(s.Contains(Lines(".loopV2", "\tlda    #%00000110", "\tsta    $2001", "\tlda    #$24", "\tsta    <$20")), "16x16 tile")
+            Check(s.Contains(Lines("\tsty    <$22", "\tldx    #0", "\tstx    <$21", "\tcpy    #15")), "16x16 column from 0 on each row")
             Check(s.EndsWith(Lines("\tlda #%11001000", "\tsta $2000", "\tlda #%00011000", "\tsta $2001") & vbTab & ";-------------------------------"), "16x16 end")
             .CheckBox1.Checked = False
             .Radio8x8.Checked = True
@@ -355,7 +382,9 @@ Module NesProcTests
             .ComboCount.SelectedIndex = 1
             .ComboTileSize.Text = "5"
             Dim s As String = Inserted(.ButtonOK)
-            Check(s.StartsWith(Lines("Spawn", "\tINC WaitF", "\tlda <WaitF", "\tcmp #30", "\tbcc .return")), "frame spawn")
+            Check(s.StartsWith(Lines("Spawn", "\tINC WaitF", "\tlda <WaitF", "\tcmp #30", "\tbcc .return", "\tlda #0", "\tsta <WaitF")), "frame spawn")
+            Check(s.Contains(Lines("\tjmp .return ", ".tobasu ", "\tinx ", "\tcpx #2 ")), "spawn over 2 slots")
+            Check(s.Contains(Lines("\tbcc .reset", ".tobasu ", "\tinx ", "\tcpx #2 ")), "move over 2 slots")
             Check(s.Contains(Lines("\tlda #100", "\tsta <TamaX,x ", "\tlda #200", "\tsta <TamaY,x ")), "spawn position")
             Check(s.Contains(Lines("Move", "\t;x=0; ")), "move routine")
             Check(s.Contains(Lines("\tadc #-3", "\tsta TamaY,x", "\t\tlda TamaY,x", "\tcmp #10", "\tbcc .reset")), "move and removal")
@@ -373,6 +402,7 @@ Module NesProcTests
             .ComboKey.SelectedIndex = 4
             .ComboDelX.SelectedIndex = 1
             .ComboOBJSize.SelectedIndex = 1
+            Eq(" 4", .ComboCount.Items(.ComboCount.Items.Count - 1), "largest count offered")
             .ComboCount.SelectedIndex = 0
             .ComboTileSize.Text = "3"
             Dim s As String = Inserted(.ButtonOK)
@@ -457,6 +487,10 @@ Module NesProcTests
             Refuses(.Button1)
             .ComboBox1.Text = "#$12"
             .TextPalTBL.Text = ""
+            Refuses(.Button1)
+            .TextPalTBL.Text = "PalTbl"
+            .ComboFrameWait.SelectedIndex = -1
+            .ComboFrameWait.Text = ""
             Refuses(.Button1)
             .Hide()
         End With

@@ -44,6 +44,69 @@ Module ProjectTests
         Forms.NesImageEditor.Close()
     End Sub
 
+    ''' <summary>NewProject reads the copied template beside the exe, whatever the working folder.</summary>
+    Sub NewProjectFromOtherFolder()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            Eq(0, CreateProject("away"), "messages")
+            Check(Forms.Form1.TextBox1.Text.StartsWith(";away;NES;away;"), "template loaded")
+        Finally
+            Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        End Try
+    End Sub
+
+    ''' <summary>A space in the install folder is not a space in the project name.</summary>
+    Sub NewProjectInFolderWithSpace()
+        Dim base As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim install As String = Path.Combine(base, "install dir")
+        If Directory.Exists(install) Then Directory.Delete(install, True)
+        Directory.CreateDirectory(Path.Combine(install, "nes"))
+        For Each f As String In Directory.GetFiles("nes")
+            File.Copy(f, Path.Combine(install, "nes", Path.GetFileName(f)), True)
+        Next
+        ' Mono keeps the domain's live setup here; its ApplicationBase is what BaseDirectory returns.
+        Dim setup As AppDomainSetup = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(AppDomain.CurrentDomain, Nothing)
+        setup.ApplicationBase = install & "/"
+        Try
+            Eq(0, CreateProject("spaced"), "messages")
+            Check(File.Exists(Path.Combine(install, "Project", "NES", "spaced", "stg.txt")), "template copied")
+            Check(Forms.Form1.TextBox1.Text.StartsWith(";spaced;NES;spaced;"), "template loaded")
+        Finally
+            setup.ApplicationBase = base
+        End Try
+    End Sub
+
+    ''' <summary>Draw8x8 draws tile 1 of the project's lw.spr, and the form shows what it drew.</summary>
+    Sub ImageEditorDraws()
+        Forms.Form1.NesImageEditorMenu.PerformClick()
+        With Forms.NesImageEditor
+            .Draw8x8(1, 8, 8)
+            .Draw8x8(1, 24, 8)
+            Dim canvas As Bitmap = .canvas
+            Dim shade As New Dictionary(Of Integer, Integer) From {{50, 0}, {100, 1}, {200, 2}, {255, 3}}
+            For Each left As Integer In {8, 24}
+                Dim rows As New List(Of String)
+                For Each y As Integer In {0, 1, 7}
+                    Dim row As String = ""
+                    For x As Integer = 0 To 7
+                        row &= shade(canvas.GetPixel(left + x, 8 + y).R)
+                    Next
+                    rows.Add(row)
+                Next
+                Eq("11332200 00000000 00000001", String.Join(" ", rows), "tile 1 at " & left)
+            Next
+            Eq(0, canvas.GetPixel(16, 8).ToArgb() Or canvas.GetPixel(8, 16).ToArgb(), "nothing drawn beside or below the tile")
+            For i As Integer = 1 To 2
+                .Refresh()
+                Application.DoEvents()
+                Dim shown As Bitmap = .PictureBox1.Image
+                Eq(Color.FromArgb(0, 0, 0).ToArgb(), shown.GetPixel(8, 8).ToArgb(), "a drawn dot after paint " & i)
+                Eq(Color.FromArgb(255, 200, 0).ToArgb(), shown.GetPixel(16, 8).ToArgb(), "the background after paint " & i)
+            Next
+            .Close()
+        End With
+    End Sub
+
     ''' <summary>Tile 1 of the project's lw.spr shows: its low plane in bytes 16-23, its high plane in 24-31.</summary>
     Sub ObjReWritePreview()
         Eq(0, CreateProject("tiles"), "messages")
@@ -92,9 +155,14 @@ Module ProjectTests
             Check(routine.StartsWith(vbTab & ";--------APU Create MUSIC Data Table Begin------" & vbCrLf & "PlayMYBGM" & vbCrLf), "routine start")
             Check(routine.Contains(vbTab & "cmp songLL, x" & vbCrLf) AndAlso routine.Contains(vbTab & "lda song, x" & vbCrLf), "routine reads both tables")
             Check(routine.EndsWith(vbTab & ";--------APU Create MUSIC Data Table End--------" & vbCrLf &
-                "song:  " & vbTab & Lines("\t.db DO", "\t.db DOS+12", "\t.db SI", "\t.db -1") &
-                "songLL:  " & vbTab & Lines("\t.db L8", "\t.db L8", "\t.db L4", "\t.db -1")), "tables with their terminator")
+                "song:  " & vbTab & Lines("\t.db DO", "\t.db DOS+12", "\t.db SI", "\t.db -1", "") &
+                "songLL:  " & vbTab & Lines("\t.db L8", "\t.db L8", "\t.db L4", "\t.db -1", "")), "tables with their terminator")
         End With
+        ' Reopened, OK again: each terminator stays a row of its own.
+        Editor("main:" & vbCrLf, 7)
+        Open(Forms.NesProc.Button23)
+        Check(Inserted(Forms.Music.ButtonOK).EndsWith("song:  " & vbTab & Lines("\t.db DO", "\t.db DOS+12", "\t.db SI", "\t.db -1", "\t.db -1", "") &
+            "songLL:  " & vbTab & Lines("\t.db L8", "\t.db L8", "\t.db L4", "\t.db -1", "\t.db -1", "")), "tables after a second OK")
     End Sub
 
     Sub MusicWithoutRec()

@@ -30,6 +30,10 @@ Module StartTests
         Check(Forms.NesEvent.Visible, "NesEvent shown")
         Forms.NesProc.Hide()
         Forms.NesEvent.Hide()
+        ' Before any project the image editor opens with nothing read.
+        Forms.Form1.NesImageEditorMenu.PerformClick()
+        Check(Forms.NesImageEditor.Visible, "NesImageEditor shown")
+        Forms.NesImageEditor.Close()
     End Sub
 
     Sub CalcInserts()

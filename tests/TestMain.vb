@@ -24,14 +24,17 @@ Module TestMain
 
         Run("start: the main window with its title, menu and empty editor", AddressOf StartTests.MainWindowStarts)
         Run("Form1 保存 without a project writes nothing", AddressOf StartTests.SaveWithoutProject)
-        Run("Form1 menu opens NesProc and NesEvent", AddressOf StartTests.MenuOpensMenus)
+        Run("Form1 menu opens NesProc, NesEvent and, before a project, NesImageEditor", AddressOf StartTests.MenuOpensMenus)
         Run("Calc inserts its code at the cursor", AddressOf StartTests.CalcInserts)
         Run("Calc refuses empty fields", AddressOf StartTests.CalcRefusesEmpty)
 
         Run("NewProject copies the template, loads it and 保存 writes it", AddressOf ProjectTests.NewProjectAndSave)
         Run("NewProject refuses bad names without copying", AddressOf ProjectTests.NewProjectRefusesNames)
         Run("Form1 menu opens NesImageEditor on the project", AddressOf ProjectTests.ImageEditorOpens)
+        Run("NewProject from another working folder", AddressOf ProjectTests.NewProjectFromOtherFolder)
+        Run("NewProject in an install folder with a space", AddressOf ProjectTests.NewProjectInFolderWithSpace)
         Run("OBJReWrite previews the chosen tile of lw.spr", AddressOf ProjectTests.ObjReWritePreview)
+        Run("NesImageEditor draws a tile of lw.spr and shows it", AddressOf ProjectTests.ImageEditorDraws)
         Run("Music records played notes with REC and inserts the tune", AddressOf ProjectTests.MusicRecordsAndInserts)
         Run("Music records nothing without REC, and refuses an empty name", AddressOf ProjectTests.MusicWithoutRec)
         Run("PalletChange: a click on the palette fills the chosen change box", AddressOf ProjectTests.PaletteClick)
@@ -59,7 +62,7 @@ Module TestMain
         Run("PalletChange's OK", AddressOf NesProcTests.PalletChangeOK)
         Run("BG16x16", AddressOf NesProcTests.BG16x16)
         Run("Sound square, triangle and noise", AddressOf NesProcTests.Sound)
-        Run("Sound's octave steps", AddressOf NesProcTests.SoundOctaves)
+        Run("Sound's second square wave and the note SI", AddressOf NesProcTests.SoundOctaves)
         Run("LabelAndJump forward and backward", AddressOf NesProcTests.LabelAndJump)
         Run("ScreenFullTile 8x8 and 16x16", AddressOf NesProcTests.ScreenFullTile)
         Run("LinerSearch frame spawn with 8x8 drawing", AddressOf NesProcTests.LinerSearchFrame)
@@ -68,7 +71,7 @@ Module TestMain
         Run("the first commit's dialogs refuse empty fields", AddressOf NesProcTests.RefuseEmpty)
 
         Run("Variable immediate form, and its range checks", AddressOf NesEventTests.VariableImmediate)
-        Run("Variable's $ form branches to its own label", AddressOf NesEventTests.VariableAddress)
+        Run("Variable's $ form branches to its own label, the label first unless 後ろ", AddressOf NesEventTests.VariableAddress)
 
         closer.Stop()
         Console.WriteLine(passed & " passed, " & failed & " failed")
