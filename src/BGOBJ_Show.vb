@@ -11,7 +11,7 @@ Public Class BGOBJ_Show
     Dim ShowName As Integer
     Dim ColorType As Integer
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckShowBG.CheckedChanged
+    Private Sub CheckShowBG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckShowBG.CheckedChanged
         ' Each handler flips its counter once per change, so the counter matches Checked only
         ' because every box starts unchecked.
         bg = bg Xor 1 '反転
@@ -138,7 +138,7 @@ Public Class BGOBJ_Show
         NesProc.Hide()
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckVBlank.CheckedChanged
+    Private Sub CheckVBlank_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckVBlank.CheckedChanged
         '反転
         v_blank2 = v_blank2 Xor 1
 
@@ -153,7 +153,7 @@ Public Class BGOBJ_Show
 
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckShowOBJ.CheckedChanged
+    Private Sub CheckShowOBJ_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckShowOBJ.CheckedChanged
         obj = obj Xor 1
 
         If (obj = 0) Then
@@ -166,7 +166,7 @@ Public Class BGOBJ_Show
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckVRAMINC.CheckedChanged
+    Private Sub CheckVRAMINC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckVRAMINC.CheckedChanged
 
         VramInc = VramInc Xor 1
 

@@ -102,11 +102,11 @@ Public Class Calc
     End Sub
 
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboOP.SelectedIndexChanged
+    Private Sub ComboOP_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboOP.SelectedIndexChanged
 
     End Sub
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboOP.TextChanged
+    Private Sub ComboOP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboOP.TextChanged
         OP = ComboOP.SelectedIndex
     End Sub
 End Class

@@ -314,11 +314,11 @@ Public Class KurikaeshiLoop
 
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckChgTile.CheckedChanged
+    Private Sub CheckChgTile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckChgTile.CheckedChanged
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckChgStatus.CheckedChanged
+    Private Sub CheckChgStatus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckChgStatus.CheckedChanged
 
     End Sub
 

@@ -67,7 +67,7 @@ Public Class LinerSearch
     ''' Form1's editor. No field is checked for emptiness or range; each text goes into the output
     ''' as typed.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         Dim FlagMoveRAM As String = ""
         Dim Validate As String = ""
         Dim ShowOBJDraw As String = ""
@@ -582,7 +582,7 @@ Public Class LinerSearch
     End Sub
 
 
-    Private Sub ComboOBJ_XSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboOBJSize.SelectedIndexChanged
+    Private Sub ComboOBJSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboOBJSize.SelectedIndexChanged
 
         ComboTileSize.Enabled = True
 
@@ -631,7 +631,7 @@ Public Class LinerSearch
 
     ''' <summary>
     ''' Only the newly checked button acts here. The event for the button losing its check needs no
-    ''' handling, because the partner handler sets both combos. Button1_Click reads
+    ''' handling, because the partner handler sets both combos. ButtonOK_Click reads
     ''' ComboMoveFrame.Enabled, so these two handlers decide which spawn code is generated.
     ''' </summary>
     Private Sub RadioFrameType_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioFrameType.CheckedChanged

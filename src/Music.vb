@@ -279,7 +279,7 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
         Index = ComboOct.SelectedIndex
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckRec.CheckedChanged
+    Private Sub CheckRec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckRec.CheckedChanged
     End Sub
 
     Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click

@@ -204,7 +204,7 @@ Public Class PalletChange
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckScroll.CheckedChanged
+    Private Sub CheckScroll_CheckedChanged(sender As Object, e As EventArgs) Handles CheckScroll.CheckedChanged
 
 
     End Sub
