@@ -44,7 +44,6 @@ Public Class BGOBJ_Show
 
         ' Inserts after the end of the selection, so selected text is kept.
         Dim saki As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim moto As String = Form1.TextBox1.Text
         Dim up(8) As String
         Dim down(8) As String
 

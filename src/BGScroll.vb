@@ -38,7 +38,6 @@ Public Class BGScroll
         Else
             ' Inserting after the selection end keeps any selected text.
             Dim start As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Dim text As String = Form1.TextBox1.Text
             Dim nametable(4) As String
             nametable(0) = "00"
             nametable(1) = "01"

@@ -20,8 +20,6 @@ Public Class BGWrite
         ' Inserts after the end of the selection, so any selected text is kept rather than
         ' replaced.
         select_start = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim oldtext As String
-        oldtext = Form1.TextBox1.Text
 
         Dim Content As String
         Dim Str0 As String
@@ -187,11 +185,8 @@ Public Class BGWrite
         End If
 
         select_start = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim oldtext As String
-        oldtext = Form1.TextBox1.Text
 
         Dim Content As String
-        Dim Str0 As String
         Dim Str1 As String
         Dim Str2 As String
         Dim Str3 As String

@@ -50,9 +50,6 @@ Public Class Calc
         ' Code goes after the end of the selection, so any selected text stays in place.
         Dim a As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
-        Dim textbox11 As String = Form1.TextBox1.Text
-
-        Dim TEXT1 As String = ""
         Dim TEXT2 As String = ""
         Dim TEXT3 As String = ""
 

@@ -55,7 +55,6 @@ Public Class LabelAndJump
             ' The insertion point is the end of the selection, so selected text stays in place
             ' ahead of the block.
             Dim SelectBar As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Dim FormSel As String = Form1.TextBox1.Text
 
             ' List entries start with "<" or "$" and are not numeric, so only typed numbers become
             ' immediates, e.g. "5" becomes "#5". The prefixed text is written back, and "#5" is

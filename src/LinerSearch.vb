@@ -74,14 +74,6 @@ Public Class LinerSearch
         Dim ValidateKey As String = ""
         Dim NowDelConstSrc As String = ""
 
-        Dim NowShowOBJNum As String = ""
-
-
-
-
-        NowShowOBJNum = ShowOBJNum.Text
-
-
         '消滅条件の判断
 
         If ComboDelX.Text = "X<10" Then
@@ -557,7 +549,6 @@ Public Class LinerSearch
         ' The insertion point is the end of the current selection. Selected text in the editor is
         ' kept, and the generated code goes after it.
         Dim XX As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim cache As String = Form1.TextBox1.Text
         Dim cache2 As String = Validate & ShowOBJDraw
         Dim cache3 As String = cache2
 

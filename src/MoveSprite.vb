@@ -44,10 +44,7 @@ Public Class MoveSprite
         Dim PresetPoint As Integer
         ' Inserting at the end of the selection keeps any selected text rather than replacing it.
         PresetPoint = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim bufStr, outputStr As String
-
-        'テキストボックスの文字列を全部取り出す
-        bufStr = Form1.TextBox1.Text
+        Dim outputStr As String
 
         outputStr = ""
         ' When neither radio button is checked, the variable-name branch is taken.

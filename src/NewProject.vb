@@ -34,24 +34,22 @@ Public Class NewProject
         ' Only the name is tested; the folders are passed to xcopy in quotes.
         check = TextBox1.Text.Contains(" ")
 
-        Dim result As Integer
-
         If check = True Then
-            result = MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
+            MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
         End If
 
         'コマンドラインに渡せない文字を含む名前は使えないようにする
         If TextBox1.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse TextBox1.Text.Contains("%") Then
-            result = MsgBox("プロジェクト名に使用できない文字が含まれていますので別のプロジェクト名にしてください")
+            MsgBox("プロジェクト名に使用できない文字が含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
         End If
 
         '名前が"NES"は使えないようにする
         If TextBox1.Text.ToUpper = "NES" Then
-            result = MsgBox("プロジェクト名にNESなので別のプロジェクト名にしてください")
+            MsgBox("プロジェクト名にNESなので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
         End If
@@ -152,17 +150,15 @@ Public Class NewProject
         Dim check As Boolean
         check = TextBox1.Text.Contains(" ")
 
-        Dim result As Integer
-
         If check = True Then
-            result = MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
+            MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
         End If
 
         'コマンドラインに渡せない文字を含む名前は使えないようにする
         If TextBox1.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse TextBox1.Text.Contains("%") Then
-            result = MsgBox("プロジェクト名に使用できない文字が含まれていますので別のプロジェクト名にしてください")
+            MsgBox("プロジェクト名に使用できない文字が含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
         End If

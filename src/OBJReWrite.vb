@@ -142,9 +142,7 @@ Public Class OBJReWrite
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Code is inserted after the selection, so selected text is kept rather than replaced.
         Dim myIP As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim WriteStr As String
         Dim LocStr As String
-        WriteStr = Form1.TextBox1.Text
 
         Dim SelectReadyStr As String
         ' Each sprite takes four bytes at $0300, so the slot number is shifted left twice to get

@@ -33,8 +33,7 @@ Public Class POW_BIN_N_
 
         ' Code goes after the selection, so selected text is kept.
         Dim strPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim txtSt As String = Form1.TextBox1.Text
-        Dim strx, struby, stry, strb As String
+        Dim struby, stry, strb As String
         stry = ""
         Dim rob As Boolean() = New Boolean(8) {}
         rob(0) = RadioButton1.Checked
@@ -66,7 +65,7 @@ Public Class POW_BIN_N_
             End If
         Next
         struby = vbTab & "sta " & ComboBox1.Text & vbCrLf & vbTab & ";------------------------------"
-        strb = strx + stry + struby
+        strb = stry + struby
         ' Setting Text resets the caret, so it is put back before the inserted block.
         Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(strPos, strb)
         Form1.TextBox1.Select(strPos, 0)

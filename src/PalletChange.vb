@@ -56,11 +56,6 @@ Public Class PalletChange
 
         ' Text goes in after the selection, so the selected text stays.
         Dim OutputSelectPoint As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        '静的テキストの最後まで取得
-        Dim stxt As String = Form1.TextBox1.Text
-
-        '挿入する文字列
-        Dim txt As String = ""
 
         Dim ClsTxt1 As String = ""
         ' These $2001 writes turn background and sprite display off before the VRAM write and back

@@ -13,7 +13,6 @@ Public Class ScreenFullTile
 
         ' Inserting at the end of the selection keeps any selected text rather than replacing it.
         Dim st As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim sr As String = Form1.TextBox1.Text
 
         ' This flag becomes the leading bit of the value written to $2000 in the 16x16 routine.
         If CheckBox1.Checked = True Then VBlankWarikomiFlag = 1 Else VBlankWarikomiFlag = 0

@@ -11,12 +11,11 @@ Public Class Sound
             Exit Sub
         End If
 
-        Dim p As Integer, syoribangou As String, text As String, seikei As String
+        Dim p As Integer, text As String, seikei As String
         Dim ondai2 As Integer
         ' The insertion point is the end of the selection, so the selected text is kept and the
         ' new code goes after it.
         p = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        syoribangou = Form1.TextBox1.SelectedText
 
         wav = ComboBox2.Text
 
@@ -87,7 +86,6 @@ Public Class Sound
         ComboBox1.Items.Add("三角波")
         ComboBox1.Items.Add("ノイズ")
 
-        Dim rate As Double = 220
         Dim srt(48) As String
 
         ' These names are emitted verbatim after "lda #", so renaming one changes the generated

@@ -11,11 +11,9 @@ Public Class SpriteUpdate
         ' Inserting after the selection keeps any selected text.
         Dim SearchStart As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
-        Dim str As String
         Dim at As String
         Dim at2 As String
 
-        str = Form1.TextBox1.Text
         at = ""
         ' Each pair is an immediate load then a store, so TextPal "3" with TextVariaP "pal" gives
         ' "lda #3", "sta pal".

@@ -35,13 +35,11 @@ Public Class SwapRem
         '処理文字列
         Dim SwapSrc As String
         Dim StrPos As Integer
-        Dim WorkStr As String
         Dim EditStr As String
 
         ' Generated code goes after the end of the selection; the selected text is kept, not
         ' replaced.
         StrPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        WorkStr = Form1.TextBox1.Text
         EditStr = ""
 
         If RadioButton1.Checked Then

@@ -75,7 +75,6 @@ Public Class Variable
             End If
             ' Inserting at the selection end keeps the selected text before the block.
             Dim J As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Dim textAll As String = Form1.TextBox1.Text
             Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(J, AA)
             Form1.TextBox1.Select(J, 0)
             Form1.TextBox1.Focus()
@@ -104,7 +103,6 @@ Public Class Variable
                            ComboBox2.SelectedItem + "処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine
             End If
             Dim J As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Dim textAll As String = Form1.TextBox1.Text
             Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(J, AA)
             Form1.TextBox1.Select(J, 0)
             Form1.TextBox1.Focus()

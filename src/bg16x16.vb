@@ -9,7 +9,6 @@ Public Class BG16x16
 
         'カーソル位置を得る
         Dim SrcTxtEndPosition As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim MainSrcTxt As String = Form1.TextBox1.Text
 
         Dim XNumber As String
         Dim YNumber As String
