@@ -186,7 +186,6 @@ Public Class BGWrite
 
         select_start = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
-        Dim Content As String
         Dim Str1 As String
         Dim Str2 As String
         Dim Str3 As String
@@ -255,10 +254,8 @@ Public Class BGWrite
         Dim Str8 As String
         Str8 = vbTab & Str1 & vbCrLf & vbTab & "STX WX" & vbCrLf & vbTab & Str2 & vbCrLf & vbTab & "STY WY" & vbCrLf & vbTab & "JSR SetRead" & vbCrLf & vbTab & Str10 & vbCrLf & vbTab & "stx $2005" & vbCrLf & vbTab & Str11 & vbCrLf & vbTab & "stx $2005" & vbCrLf
 
-        Content = Str8
-
         '現在のカーソル位置に指定文字を挿入
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(select_start, Content)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(select_start, Str8)
         Form1.TextBox1.Select(select_start, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()

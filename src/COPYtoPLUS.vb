@@ -17,9 +17,7 @@ Public Class COPYtoPLUS
                 Case "24" : INS = vbTab + "LDA " + TextSRC.Text + vbNewLine + vbTab + "clc" + vbNewLine + vbTab + "adc #24" + vbNewLine + vbTab + "STA " + TextDEST.Text + vbNewLine
             End Select
         End If
-        Dim s As String
-        s = INS
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(INSLOCAL, s)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(INSLOCAL, INS)
         Form1.TextBox1.Select(INSLOCAL, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()

@@ -75,7 +75,6 @@ Public Class KurikaeshiLoop
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Dim 選択開始点 As Integer
-        Dim 挿入テキストすとりんぐ As String
 
         Dim Joukenarray(6) As String
 
@@ -291,11 +290,9 @@ Public Class KurikaeshiLoop
         ' In normal mode EightText stays empty and only ForeText is inserted.
         InsertText = ForeText + EightText
 
-        挿入テキストすとりんぐ = InsertText
-
         ' Text goes in at the end of the selection, so the selected text is kept. SelectionStart
         ' 10 with SelectionLength 4 inserts at 14.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(選択開始点, 挿入テキストすとりんぐ)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(選択開始点, InsertText)
 
         ' Replacing Text moves the caret, so it is put back at the start of the inserted block.
         Form1.TextBox1.Select(選択開始点, 0)

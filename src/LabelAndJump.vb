@@ -141,11 +141,9 @@ Public Class LabelAndJump
             End If
 
 
-            Dim InsertStr As String = StrInsert
-
             ' Assigning Text moves the caret, so it is put back at the start of the inserted
             ' block.
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SelectBar, InsertStr)
+            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SelectBar, StrInsert)
             Form1.TextBox1.Select(SelectBar, 0)
             Form1.TextBox1.Focus()
             Form1.TextBox1.ScrollToCaret()

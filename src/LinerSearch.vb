@@ -549,12 +549,10 @@ Public Class LinerSearch
         ' The insertion point is the end of the current selection. Selected text in the editor is
         ' kept, and the generated code goes after it.
         Dim XX As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-        Dim cache2 As String = Validate & ShowOBJDraw
-        Dim cache3 As String = cache2
 
         ' Assigning Text replaces the whole editor contents, which loses the caret and the scroll
         ' position; the lines below restore them.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(XX, cache3)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(XX, Validate & ShowOBJDraw)
 
 
         ' The caret is placed at the start of the inserted block, not after it.

@@ -55,12 +55,8 @@ Public Class MoveSprite
             outputStr = vbTab & ";-----Y増分 jsr SetSpriteの前に置くこと-----" & vbCrLf & vbTab & "LDA Sprite1_Y+4*" & Str(ComboBox1.Text) & vbCrLf & vbTab & "clc" & vbCrLf & vbTab & "adc #" & TextBox2.Text & vbCrLf & vbTab & "sta Sprite1_Y+4*" & Str(ComboBox1.Text) & vbCrLf & vbTab & ";-----X増分 jsr SetSpriteの前に置くこと-----" & vbCrLf & vbTab & "LDA Sprite1_X+4*" & Str(ComboBox1.Text) & vbCrLf & vbTab & "clc" & vbCrLf & vbTab & "adc #" & TextBox1.Text & vbCrLf & vbTab & "sta Sprite1_X+4*" & Str(ComboBox1.Text) & vbCrLf & vbTab & ";------------OBJ MOVE PROC---------------------" & vbCrLf
         End If
 
-        '書き込む文字列を代入
-        Dim WriteStr As String
-        WriteStr = outputStr
-
         'ここで文字列を挿入してる
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(PresetPoint, WriteStr)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(PresetPoint, outputStr)
 
         'カーソル位置を変更
         Form1.TextBox1.Select(PresetPoint, 0)

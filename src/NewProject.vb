@@ -30,11 +30,8 @@ Public Class NewProject
             Exit Sub
         End If
 
-        Dim check As Boolean
         ' Only the name is tested; the folders are passed to xcopy in quotes.
-        check = TextBox1.Text.Contains(" ")
-
-        If check = True Then
+        If TextBox1.Text.Contains(" ") Then
             MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub
@@ -147,10 +144,7 @@ Public Class NewProject
             Exit Sub
         End If
 
-        Dim check As Boolean
-        check = TextBox1.Text.Contains(" ")
-
-        If check = True Then
+        If TextBox1.Text.Contains(" ") Then
             MsgBox("プロジェクト名に半角スペースが含まれていますので別のプロジェクト名にしてください")
             TextBox1.Text = ""
             Exit Sub

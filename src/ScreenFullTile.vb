@@ -18,7 +18,6 @@ Public Class ScreenFullTile
         If CheckBox1.Checked = True Then VBlankWarikomiFlag = 1 Else VBlankWarikomiFlag = 0
 
         Dim s As String
-        Dim s1 As String
 
         If Radio8x8.Checked = True Then
 
@@ -136,9 +135,8 @@ vbCr & vbLf & _
 	"	sta $2001" & vbCr & vbLf & _
 	"	;-------------------------------")
         End If
-        s1 = s
         ' st comes from the current selection, so it never passes the end of the text.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(st, s1)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(st, s)
         ' The caret goes to the start of the inserted block with nothing selected.
         Form1.TextBox1.Select(st, 0)
         Form1.TextBox1.Focus()

@@ -11,7 +11,7 @@ Public Class Sound
             Exit Sub
         End If
 
-        Dim p As Integer, text As String, seikei As String
+        Dim p As Integer, seikei As String
         Dim ondai2 As Integer
         ' The insertion point is the end of the selection, so the selected text is kept and the
         ' new code goes after it.
@@ -67,8 +67,7 @@ Public Class Sound
             End If
         End If
 
-        text = paramater
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(p, text)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(p, paramater)
         ' Assigning Text resets the caret, so it is put back at the start of the inserted code.
         Form1.TextBox1.Select(p, 0)
         Form1.TextBox1.Focus() '再度テキストボックスをアクティブにする
@@ -93,14 +92,11 @@ Public Class Sound
         srt(0) = "DO" : srt(1) = "DOS" : srt(2) = "RE" : srt(3) = "RES" : srt(4) = "MI" : srt(5) = "FA" : srt(6) = "FAS" : srt(7) = "SO" : srt(8) = "SOS" : srt(9) = "RA" : srt(10) = "RAS" : srt(11) = "SI"
 
         For i As Integer = 1 To 12
-            Dim temp As String = srt(i - 1)
-            ComboBox2.Items.Add(temp)
+            ComboBox2.Items.Add(srt(i - 1))
         Next
 
-        Dim oct2 As String
         For i As Integer = 0 To 5
-            oct2 = Str(i)
-            ComboBox3.Items.Add(oct2)
+            ComboBox3.Items.Add(Str(i))
         Next
 
         'ノイズ

@@ -11,17 +11,12 @@ Public Class SpriteUpdate
         ' Inserting after the selection keeps any selected text.
         Dim SearchStart As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
-        Dim at As String
-        Dim at2 As String
+        Dim TextAdd As String
 
-        at = ""
         ' Each pair is an immediate load then a store, so TextPal "3" with TextVariaP "pal" gives
         ' "lda #3", "sta pal".
-        at = "	lda #" + TextPal.Text + vbCrLf + "	sta " + TextVariaP.Text + vbCrLf + "	lda #" + TextOBJNum.Text + vbCrLf + "	sta " + TextVariaT.Text + vbCrLf + "	lda #" + TextX.Text + vbCrLf + "	sta " + TextVariaX.Text + vbCrLf + "	lda #" + TextY.Text + vbCrLf + "	sta " + TextVariaY.Text + vbCrLf
+        TextAdd = "	lda #" + TextPal.Text + vbCrLf + "	sta " + TextVariaP.Text + vbCrLf + "	lda #" + TextOBJNum.Text + vbCrLf + "	sta " + TextVariaT.Text + vbCrLf + "	lda #" + TextX.Text + vbCrLf + "	sta " + TextVariaX.Text + vbCrLf + "	lda #" + TextY.Text + vbCrLf + "	sta " + TextVariaY.Text + vbCrLf
 
-        at2 = at
-        Dim TextAdd As String
-        TextAdd = at2
         ' Setting Text resets the caret, hence the Select below.
         Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SearchStart, TextAdd)
         Form1.TextBox1.Select(SearchStart, 0)

@@ -33,7 +33,6 @@ Public Class SwapRem
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '処理文字列
-        Dim SwapSrc As String
         Dim StrPos As Integer
         Dim EditStr As String
 
@@ -91,8 +90,7 @@ Public Class SwapRem
 
         End If
 
-        SwapSrc = EditStr
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(StrPos, SwapSrc)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(StrPos, EditStr)
         ' The caret ends at the start of the inserted code.
         Form1.TextBox1.Select((StrPos), 0)
         Form1.TextBox1.Focus()
