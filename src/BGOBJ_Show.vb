@@ -57,7 +57,7 @@ Public Class BGOBJ_Show
 
         ' SelectedIndex is -1 when the text was typed rather than picked, which falls to Case Else
         ' below.
-        Dim ShowPage As Integer = CInt(Val(ComboShowNamePage.SelectedIndex))
+        Dim ShowPage As Integer = ComboShowNamePage.SelectedIndex
         Dim shownumber As String = ""
 
         up(1) = "1"

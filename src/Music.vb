@@ -129,11 +129,11 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
         ' The note/REST table is labelled with the bare name and the length table with name plus
         ' "LL". This matches the two label references built into the routine above.
         subsubstr(7) = TextMusicName.Text
-        subsubstr(8) = ":  " & vbTab.ToString()
+        subsubstr(8) = ":  " & vbTab
         subsubstr(9) = TextBox1.Text
         subsubstr(10) = vbCrLf
         subsubstr(11) = TextMusicName.Text
-        subsubstr(12) = "LL:  " & vbTab.ToString()
+        subsubstr(12) = "LL:  " & vbTab
         subsubstr(13) = TextBox2.Text
         subsubstr(14) = vbCrLf
 

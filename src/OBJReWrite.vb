@@ -148,10 +148,10 @@ Public Class OBJReWrite
         ' Each sprite takes four bytes at $0300, so the slot number is shifted left twice to get
         ' its offset. Example: slot 5 gives X = 20.
         SelectReadyStr = _
-            Chr(9) + "lda #" + ComboBox3.Text + vbCrLf + _
-            Chr(9) + "asl a" + vbCrLf + _
-            Chr(9) + "asl a " + vbCrLf + _
-            Chr(9) + "tax" + vbCrLf
+            vbTab + "lda #" + ComboBox3.Text + vbCrLf + _
+            vbTab + "asl a" + vbCrLf + _
+            vbTab + "asl a " + vbCrLf + _
+            vbTab + "tax" + vbCrLf
 
         Dim YLocStr As String
         Dim XLocStr As String
@@ -159,32 +159,32 @@ Public Class OBJReWrite
         ' Text starting with "$" is emitted as an address to load from. Anything else goes through
         ' Val as an immediate, so non-numeric text becomes 0.
         If Mid(TextBox2.Text, 1, 1) = "$" Then
-            YLocStr = Chr(9) + "lda " + TextBox2.Text + vbCrLf
+            YLocStr = vbTab + "lda " + TextBox2.Text + vbCrLf
         Else
-            YLocStr = Chr(9) + "lda #" + Str(Val(TextBox2.Text)) + vbCrLf
+            YLocStr = vbTab + "lda #" + Str(Val(TextBox2.Text)) + vbCrLf
         End If
         ' Y goes to byte 0 of the entry. After three inx, X goes to byte 3. For slot 5 that is
         ' $0314 and $0317. Two dex then reach byte 1, the tile, and one inx byte 2, the palette.
-        XLocStr = Chr(9) + "sta $0300,x" + vbCrLf
+        XLocStr = vbTab + "sta $0300,x" + vbCrLf
         If Mid(TextBox1.Text, 1, 1) = "$" Then
-            LocStr = Chr(9) + "lda " + TextBox1.Text + vbCrLf
+            LocStr = vbTab + "lda " + TextBox1.Text + vbCrLf
         Else
-            LocStr = Chr(9) + "lda #" + Str(Val(TextBox1.Text)) + vbCrLf
+            LocStr = vbTab + "lda #" + Str(Val(TextBox1.Text)) + vbCrLf
         End If
 
         Dim OK_Str As String
         OK_Str =
-            Chr(9) + "inx" + vbCrLf + _
-            Chr(9) + "inx" + vbCrLf + _
-            Chr(9) + "inx" + vbCrLf + _
-            Chr(9) + "sta $0300,x" + vbCrLf + _
-            Chr(9) + "lda #" + ComboBox1.Text + vbCrLf + _
-            Chr(9) + "dex" + vbCrLf + _
-            Chr(9) + "dex" + vbCrLf + _
-            Chr(9) + "sta $0300,x" + vbCrLf + _
-            Chr(9) + "lda #" + ComboBox2.Text + vbCrLf + _
-            Chr(9) + "inx" + vbCrLf + _
-            Chr(9) + "sta $0300,x" + vbCrLf
+            vbTab + "inx" + vbCrLf + _
+            vbTab + "inx" + vbCrLf + _
+            vbTab + "inx" + vbCrLf + _
+            vbTab + "sta $0300,x" + vbCrLf + _
+            vbTab + "lda #" + ComboBox1.Text + vbCrLf + _
+            vbTab + "dex" + vbCrLf + _
+            vbTab + "dex" + vbCrLf + _
+            vbTab + "sta $0300,x" + vbCrLf + _
+            vbTab + "lda #" + ComboBox2.Text + vbCrLf + _
+            vbTab + "inx" + vbCrLf + _
+            vbTab + "sta $0300,x" + vbCrLf
 
         Dim SetStr As String
 

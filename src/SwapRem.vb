@@ -92,7 +92,7 @@ Public Class SwapRem
 
         Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(StrPos, EditStr)
         ' The caret ends at the start of the inserted code.
-        Form1.TextBox1.Select((StrPos), 0)
+        Form1.TextBox1.Select(StrPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
         Me.Hide()
