@@ -10,7 +10,7 @@ Public Class BGWrite
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '設定しているカスール位置取得
-        Dim select_start As Integer
+        Dim insertPos As Integer
 
         If ComboBox1.Text = "" Or ComboBox2.Text = "" Or ComboBox3.Text = "" Or ComboScrollX.Text = "" Or ComboScrollY.Text = "" Then
             MsgBox("記載不十分です")
@@ -19,7 +19,7 @@ Public Class BGWrite
 
         ' Inserts after the end of the selection, so any selected text is kept rather than
         ' replaced.
-        select_start = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        insertPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         Dim Content As String
         Dim Str0 As String
@@ -129,9 +129,9 @@ Public Class BGWrite
         Content = Str14 + Str12 + Str13
 
         '現在のカーソル位置に指定文字を挿入
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(select_start, Content)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, Content)
         ' Leaves the caret at the start of the inserted block.
-        Form1.TextBox1.Select(select_start, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 
@@ -177,14 +177,14 @@ Public Class BGWrite
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         '設定しているカスール位置取得
-        Dim select_start As Integer
+        Dim insertPos As Integer
 
         If ComboBox1.Text = "" Or ComboBox2.Text = "" Or ComboScrollX.Text = "" Or ComboScrollY.Text = "" Then
             MsgBox("記載不十分です")
             Exit Sub
         End If
 
-        select_start = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        insertPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         Dim Str1 As String
         Dim Str2 As String
@@ -255,8 +255,8 @@ Public Class BGWrite
         Str8 = vbTab & Str1 & vbCrLf & vbTab & "STX WX" & vbCrLf & vbTab & Str2 & vbCrLf & vbTab & "STY WY" & vbCrLf & vbTab & "JSR SetRead" & vbCrLf & vbTab & Str10 & vbCrLf & vbTab & "stx $2005" & vbCrLf & vbTab & Str11 & vbCrLf & vbTab & "stx $2005" & vbCrLf
 
         '現在のカーソル位置に指定文字を挿入
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(select_start, Str8)
-        Form1.TextBox1.Select(select_start, 0)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, Str8)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 

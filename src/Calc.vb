@@ -48,7 +48,7 @@ Public Class Calc
 
 
         ' Code goes after the end of the selection, so any selected text stays in place.
-        Dim a As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         Dim TEXT2 As String = ""
         Dim TEXT3 As String = ""
@@ -88,9 +88,9 @@ Public Class Calc
 
         Dim TEXT00 As String = TEXT2 + TEXT3
 
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(a, TEXT00)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, TEXT00)
         ' Setting Text moves the caret, so it is put back at the start of the inserted code.
-        Form1.TextBox1.Select(a, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         'こっからしたがForm1への移動処理
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()

@@ -54,7 +54,7 @@ Public Class LabelAndJump
         Else
             ' The insertion point is the end of the selection, so selected text stays in place
             ' ahead of the block.
-            Dim SelectBar As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+            Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
             ' List entries start with "<" or "$" and are not numeric, so only typed numbers become
             ' immediates, e.g. "5" becomes "#5". The prefixed text is written back, and "#5" is
@@ -143,8 +143,8 @@ Public Class LabelAndJump
 
             ' Assigning Text moves the caret, so it is put back at the start of the inserted
             ' block.
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SelectBar, StrInsert)
-            Form1.TextBox1.Select(SelectBar, 0)
+            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, StrInsert)
+            Form1.TextBox1.Select(insertPos, 0)
             Form1.TextBox1.Focus()
             Form1.TextBox1.ScrollToCaret()
             ' Hide keeps this instance, so Load does not run again on the next Show. AfterFlag and

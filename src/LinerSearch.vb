@@ -548,15 +548,15 @@ Public Class LinerSearch
 
         ' The insertion point is the end of the current selection. Selected text in the editor is
         ' kept, and the generated code goes after it.
-        Dim XX As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         ' Assigning Text replaces the whole editor contents, which loses the caret and the scroll
         ' position; the lines below restore them.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(XX, Validate & ShowOBJDraw)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, Validate & ShowOBJDraw)
 
 
         ' The caret is placed at the start of the inserted block, not after it.
-        Form1.TextBox1.Select(XX, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 

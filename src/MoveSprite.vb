@@ -41,9 +41,9 @@ Public Class MoveSprite
             Exit Sub
         End If
 
-        Dim PresetPoint As Integer
+        Dim insertPos As Integer
         ' Inserting at the end of the selection keeps any selected text rather than replacing it.
-        PresetPoint = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        insertPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
         Dim outputStr As String
 
         outputStr = ""
@@ -56,10 +56,10 @@ Public Class MoveSprite
         End If
 
         'ここで文字列を挿入してる
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(PresetPoint, outputStr)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, outputStr)
 
         'カーソル位置を変更
-        Form1.TextBox1.Select(PresetPoint, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         'フォーカスをテキストボックスに設定
         Form1.TextBox1.Focus()
         '選択状態にしたテキスト領域がフォームの表示範囲内にあるように

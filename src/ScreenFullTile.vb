@@ -12,7 +12,7 @@ Public Class ScreenFullTile
         End If
 
         ' Inserting at the end of the selection keeps any selected text rather than replacing it.
-        Dim st As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         ' This flag becomes the leading bit of the value written to $2000 in the 16x16 routine.
         If CheckBox1.Checked = True Then VBlankWarikomiFlag = 1 Else VBlankWarikomiFlag = 0
@@ -135,10 +135,10 @@ vbCr & vbLf & _
 	"	sta $2001" & vbCr & vbLf & _
 	"	;-------------------------------")
         End If
-        ' st comes from the current selection, so it never passes the end of the text.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(st, s)
+        ' insertPos comes from the current selection, so it never passes the end of the text.
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, s)
         ' The caret goes to the start of the inserted block with nothing selected.
-        Form1.TextBox1.Select(st, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 

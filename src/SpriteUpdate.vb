@@ -9,7 +9,7 @@ Public Class SpriteUpdate
         End If
 
         ' Inserting after the selection keeps any selected text.
-        Dim SearchStart As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         Dim TextAdd As String
 
@@ -18,8 +18,8 @@ Public Class SpriteUpdate
         TextAdd = "	lda #" + TextPal.Text + vbCrLf + "	sta " + TextVariaP.Text + vbCrLf + "	lda #" + TextOBJNum.Text + vbCrLf + "	sta " + TextVariaT.Text + vbCrLf + "	lda #" + TextX.Text + vbCrLf + "	sta " + TextVariaX.Text + vbCrLf + "	lda #" + TextY.Text + vbCrLf + "	sta " + TextVariaY.Text + vbCrLf
 
         ' Setting Text resets the caret, hence the Select below.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(SearchStart, TextAdd)
-        Form1.TextBox1.Select(SearchStart, 0)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, TextAdd)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 

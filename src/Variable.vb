@@ -74,9 +74,9 @@ Public Class Variable
                        TextBox3.Text + "より" + ComboBox2.SelectedItem + ";処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine
             End If
             ' Inserting at the selection end keeps the selected text before the block.
-            Dim J As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(J, AA)
-            Form1.TextBox1.Select(J, 0)
+            Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, AA)
+            Form1.TextBox1.Select(insertPos, 0)
             Form1.TextBox1.Focus()
             Form1.TextBox1.ScrollToCaret()
             Me.Hide()
@@ -102,9 +102,9 @@ Public Class Variable
                        TextBox2.Text + vbNewLine + vbTab + ";--------" + _
                            ComboBox2.SelectedItem + "処理--------" + vbNewLine + vbNewLine + vbTab + ";--------------------" + vbNewLine
             End If
-            Dim J As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(J, AA)
-            Form1.TextBox1.Select(J, 0)
+            Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, AA)
+            Form1.TextBox1.Select(insertPos, 0)
             Form1.TextBox1.Focus()
             Form1.TextBox1.ScrollToCaret()
             Me.Hide()
