@@ -74,7 +74,7 @@ Public Class KurikaeshiLoop
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
-        Dim 選択開始点 As Integer
+        Dim insertPos As Integer
 
         Dim Joukenarray(6) As String
 
@@ -103,10 +103,10 @@ Public Class KurikaeshiLoop
             Exit Sub
         End If
 
-        選択開始点 = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        insertPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         Dim ForeText As String
-        Dim EightText As String
+        Dim ObjLoopText As String
         Dim InsertText As String
 
         Dim TextX As String
@@ -117,7 +117,7 @@ Public Class KurikaeshiLoop
 
         ForeText = ""
         InsertText = ""
-        EightText = ""
+        ObjLoopText = ""
 
         TextX = ""
         TextY = ""
@@ -221,7 +221,7 @@ Public Class KurikaeshiLoop
 
                 ' Object updates come before the counter step, so each pass changes the object at
                 ' the index it entered with, and then moves to the next index.
-                EightText = TextX + TextY + TextT + TextS + vbCrLf + vbTab & "txa" + vbCrLf + _
+                ObjLoopText = TextX + TextY + TextT + TextS + vbCrLf + vbTab & "txa" + vbCrLf + _
                 vbTab & "clc" & vbCrLf + _
                 vbTab & "adc " + Replace("#" & ComboZoubun.Text, Space(1), String.Empty) + vbCrLf + _
                 vbTab & "tax " & vbCrLf + _
@@ -276,7 +276,7 @@ Public Class KurikaeshiLoop
                     vbTab & "sta Jiki_S,y" + vbCrLf
                 End If
 
-                EightText = TextX + TextY + TextT + TextS + vbCrLf + _
+                ObjLoopText = TextX + TextY + TextT + TextS + vbCrLf + _
                 vbTab + "tya" + vbCrLf + _
                 vbTab + "clc" + vbCrLf + _
                 vbTab + "adc " + Replace("#" & ComboZoubun.Text, Space(1), String.Empty) + vbCrLf + _
@@ -287,15 +287,15 @@ Public Class KurikaeshiLoop
             End If
         End If
 
-        ' In normal mode EightText stays empty and only ForeText is inserted.
-        InsertText = ForeText + EightText
+        ' In normal mode ObjLoopText stays empty and only ForeText is inserted.
+        InsertText = ForeText + ObjLoopText
 
         ' Text goes in at the end of the selection, so the selected text is kept. SelectionStart
         ' 10 with SelectionLength 4 inserts at 14.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(選択開始点, InsertText)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, InsertText)
 
         ' Replacing Text moves the caret, so it is put back at the start of the inserted block.
-        Form1.TextBox1.Select(選択開始点, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus()
         Form1.TextBox1.ScrollToCaret()
 

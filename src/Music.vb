@@ -52,7 +52,7 @@ Public Class Music
     ''' Each slot holds a length code, and its position matches the ComboLen item at the same index.
     ''' The two lists must stay in the same order.
     ''' </summary>
-    Dim str99(12) As String
+    Dim lenCodes(12) As String
 
     Public Sub New()
         InitializeComponent()
@@ -107,37 +107,37 @@ Public Class Music
         ' the main editor is kept.
         insertPos = (Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength)
         Dim str2 As String
-        Dim subsubstr As String() = New String(14) {}
+        Dim parts As String() = New String(14) {}
 
         ' The emitted routine increments wait, doubles it and compares it with the entry in the
         ' NameLL length table. It moves to the next note once the doubled count reaches the
         ' length, so a length byte of 8 advances when wait reaches 4.
-        subsubstr(0) = vbTab + ";--------APU Create MUSIC Data Table Begin------" + vbCrLf + "PlayMYBGM" &
+        parts(0) = vbTab + ";--------APU Create MUSIC Data Table Begin------" + vbCrLf + "PlayMYBGM" &
 vbCrLf + vbTab + "inc <wait" & vbCrLf + vbTab & "lda <wait" & vbCrLf + vbTab & "asl a" & vbCrLf + vbTab & "ldx MusicIndex" &
 vbCrLf + vbTab + ";cmp MLLL,x" + vbCrLf + vbTab + "cmp "
-        subsubstr(1) = TextMusicName.Text
-        subsubstr(2) = "LL, x" & vbCrLf + vbTab & "bcs snd2" & vbCrLf + vbTab & "jmp nosnd2" & vbCrLf & "snd2:" &
+        parts(1) = TextMusicName.Text
+        parts(2) = "LL, x" & vbCrLf + vbTab & "bcs snd2" & vbCrLf + vbTab & "jmp nosnd2" & vbCrLf & "snd2:" &
 vbCrLf + vbTab & "lda #0" & vbCrLf + vbTab & "sta <wait" & vbCrLf + vbTab & "inc <MusicIndex" & vbCrLf + vbTab & "lda <MusicIndex" &
 vbCrLf + vbTab + "tax" & vbCrLf + vbTab + "lda "
-        subsubstr(3) = TextMusicName.Text
-        subsubstr(4) = ", x" + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "sta <note3" + vbCrLf + vbTab + "lda "
-        subsubstr(5) = TextMusicName.Text
-        subsubstr(6) = ", x" & vbCrLf + vbTab & ";lda ROMANCE,x" & vbCrLf + vbTab & ";lda <MusicIndex" &
+        parts(3) = TextMusicName.Text
+        parts(4) = ", x" + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "sta <note3" + vbCrLf + vbTab + "lda "
+        parts(5) = TextMusicName.Text
+        parts(6) = ", x" & vbCrLf + vbTab & ";lda ROMANCE,x" & vbCrLf + vbTab & ";lda <MusicIndex" &
 vbCrLf + vbTab + "bmi .reset2" + vbCrLf + vbTab + "jmp .noreset" + vbCrLf + ".reset2" + vbCrLf + vbTab + "lda #0" + vbCrLf + vbTab + "sta < MusicIndex" + vbCrLf + ".noreset" &
 vbCrLf + vbTab & ";lda #8" & vbCrLf + vbTab & "lda #$FF" & vbCrLf + vbTab & "sta <vol" & vbTab & ";volは$4000に与える値" &
 vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + vbTab + ";jsr SoundPlay4" + vbCrLf + "nosnd2" + vbCrLf + ".skip" + vbCrLf + vbTab + "rts" + vbCrLf + vbTab + ";--------APU Create MUSIC Data Table End--------" + vbCrLf
         ' The note/REST table is labelled with the bare name and the length table with name plus
         ' "LL". This matches the two label references built into the routine above.
-        subsubstr(7) = TextMusicName.Text
-        subsubstr(8) = ":  " & vbTab
-        subsubstr(9) = TextBox1.Text
-        subsubstr(10) = vbCrLf
-        subsubstr(11) = TextMusicName.Text
-        subsubstr(12) = "LL:  " & vbTab
-        subsubstr(13) = TextBox2.Text
-        subsubstr(14) = vbCrLf
+        parts(7) = TextMusicName.Text
+        parts(8) = ":  " & vbTab
+        parts(9) = TextBox1.Text
+        parts(10) = vbCrLf
+        parts(11) = TextMusicName.Text
+        parts(12) = "LL:  " & vbTab
+        parts(13) = TextBox2.Text
+        parts(14) = vbCrLf
 
-        str2 = String.Concat(subsubstr)
+        str2 = String.Concat(parts)
 
         ' Assigning Text replaces the whole contents and moves the caret. The next line puts the
         ' caret back at the start of the inserted block.
@@ -225,18 +225,18 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
 
         ' These codes are written into the source as .db operands, so each one must resolve to a
         ' symbol when the source is assembled.
-        str99(0) = "L1"
-        str99(1) = "L2"
-        str99(2) = "L2_"
-        str99(3) = "L4"
-        str99(4) = "L4_"
-        str99(5) = "L8"
-        str99(6) = "L8_"
-        str99(7) = "L16"
-        str99(8) = "L16_"
-        str99(9) = "L32"
-        str99(10) = "L32_"
-        str99(11) = "L64"
+        lenCodes(0) = "L1"
+        lenCodes(1) = "L2"
+        lenCodes(2) = "L2_"
+        lenCodes(3) = "L4"
+        lenCodes(4) = "L4_"
+        lenCodes(5) = "L8"
+        lenCodes(6) = "L8_"
+        lenCodes(7) = "L16"
+        lenCodes(8) = "L16_"
+        lenCodes(9) = "L32"
+        lenCodes(10) = "L32_"
+        lenCodes(11) = "L64"
 
         ' Only the first 12 entries are filled and added to the list.
         Dim lenNames() As String = New String(12) {}
@@ -294,7 +294,7 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
             ' A rest writes REST to the note table and the current length code to the length
             ' table. One row is added to each table, so index x points to matching entries in
             ' both.
-            TextBox2.Text += vbTab + ".db " + str99(ComboLen.SelectedIndex) + vbCrLf
+            TextBox2.Text += vbTab + ".db " + lenCodes(ComboLen.SelectedIndex) + vbCrLf
         End If
     End Sub
 
@@ -324,7 +324,7 @@ vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + "jsr SoundPlay3" + vbCrLf + 
                 note = note & "+12"
             Next
             TextBox1.Text += vbTab + ".db " + note + vbCrLf
-            TextBox2.Text += vbTab + ".db " + str99(ComboLen.SelectedIndex) + vbCrLf
+            TextBox2.Text += vbTab + ".db " + lenCodes(ComboLen.SelectedIndex) + vbCrLf
         End If
     End Sub
 

@@ -121,15 +121,15 @@ Public Class NesImageEditor
 
         Dim bm2 As New BitmapPlus(bm)
         bm2.BeginAccess()
-        For o As Integer = 0 To bm.Width - 1
+        For x As Integer = 0 To bm.Width - 1
             For y As Integer = 0 To bm.Height - 1
-                Dim p As Color = bm2.GetPixel(o, y)
+                Dim p As Color = bm2.GetPixel(x, y)
                 ' Dots with zero red turn orange and others black. The source is always canvas,
                 ' so every paint gives the same colors.
                 If p.R = 0 Then
-                    bm2.SetPixel(o, y, Color.FromArgb(255, 255, 200, 0))
+                    bm2.SetPixel(x, y, Color.FromArgb(255, 255, 200, 0))
                 Else
-                    bm2.SetPixel(o, y, Color.FromArgb(255, 0, 0, 0))
+                    bm2.SetPixel(x, y, Color.FromArgb(255, 0, 0, 0))
                 End If
             Next
         Next

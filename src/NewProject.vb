@@ -14,11 +14,10 @@ Public Class NewProject
         End If
         Form1.orgfile = TextBox1.Text
 
-        Dim dir As String = System.AppDomain.CurrentDomain.BaseDirectory
         ' BaseDirectory ends in a backslash. Trimming it avoids a doubled separator when
         ' "\Project\..." is joined.
-        Dim CurrentDirectory As String = dir.TrimEnd("\"c)
-        Dim ProjectPath As String = CurrentDirectory & "\Project\NES\" & TextBox1.Text
+        Dim BaseDir As String = System.AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c)
+        Dim ProjectPath As String = BaseDir & "\Project\NES\" & TextBox1.Text
         ' SavePath, orgfile and DevID are set before validation, so a rejected name still leaves
         ' them changed.
         Form1.SavePath = ProjectPath
@@ -66,10 +65,10 @@ Public Class NewProject
         p.StartInfo.CreateNoWindow = True
         'ﾌｧｲﾙの存在確認に使う
         'form1で解析中アニメーション処理を出すかどうかの判断に利用する
-        ThatFile = CurrentDirectory & "\Project\NES\" & TextBox1.Text & "\lw.spr"
+        ThatFile = BaseDir & "\Project\NES\" & TextBox1.Text & "\lw.spr"
         'コマンドラインを指定
         p.StartInfo.Arguments = "/c " & _
-                                "xcopy """ & CurrentDirectory & "\nes\" & """ """ & CurrentDirectory & "\Project\NES\" & TextBox1.Text & "\"""
+                                "xcopy """ & BaseDir & "\nes\" & """ """ & BaseDir & "\Project\NES\" & TextBox1.Text & "\"""
         ' コマンドの実行
         p.Start()
 
@@ -133,9 +132,8 @@ Public Class NewProject
         End If
         Form1.orgfile = TextBox1.Text
 
-        Dim dir As String = System.AppDomain.CurrentDomain.BaseDirectory
-        Dim CurrentDirectory As String = dir.TrimEnd("\"c)
-        Dim ProjectPath As String = CurrentDirectory & "\Project\SNES\" & TextBox1.Text
+        Dim BaseDir As String = System.AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c)
+        Dim ProjectPath As String = BaseDir & "\Project\SNES\" & TextBox1.Text
         Form1.SavePath = ProjectPath
         ' ディレクトリの存在を確認
         If IO.Directory.Exists(ProjectPath) = True Then
@@ -171,10 +169,10 @@ Public Class NewProject
         p.StartInfo.CreateNoWindow = True
         'ﾌｧｲﾙの存在確認に使う
         'form1で解析中アニメーション処理を出すかどうかの判断に利用する
-        ThatFile = CurrentDirectory & "\Project\SNES\" & TextBox1.Text & "\lw.spr"
+        ThatFile = BaseDir & "\Project\SNES\" & TextBox1.Text & "\lw.spr"
         'コマンドラインを指定
         p.StartInfo.Arguments = "/c " & _
-                                "xcopy """ & CurrentDirectory & "\SNES\" & """ """ & CurrentDirectory & "\Project\SNES\" & TextBox1.Text & "\"""
+                                "xcopy """ & BaseDir & "\SNES\" & """ """ & BaseDir & "\Project\SNES\" & TextBox1.Text & "\"""
         ' コマンドの実行
         p.Start()
 

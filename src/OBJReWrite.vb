@@ -59,7 +59,7 @@ Public Class OBJReWrite
 
         Dim tref(256, 15) As Byte
 
-        Dim hogedata(4096) As Byte 'バッファ
+        Dim buf(4096) As Byte 'バッファ
         ' With no file set, the dialog hides instead of drawing.
         If NewProject.ThatFile = "" Then
             MsgBox("Fileが開けません")
@@ -70,14 +70,14 @@ Public Class OBJReWrite
 
         ' At most 4096 bytes are read. The buffer starts zeroed, so a shorter file leaves the
         ' remaining bytes 0, and their pixels get shade 0.
-        stream.Read(hogedata, 0, hogedata.Length)
+        stream.Read(buf, 0, buf.Length)
         stream.Close()
-        For i As Integer = 0 To hogedata.Length - 1
-            Dim s As Integer
-            Dim g As Integer
-            s = i \ tref.GetLength(1)
-            g = i Mod tref.GetLength(1)
-            tref(s, g) = hogedata(i)
+        For i As Integer = 0 To buf.Length - 1
+            Dim y As Integer
+            Dim x As Integer
+            y = i \ tref.GetLength(1)
+            x = i Mod tref.GetLength(1)
+            tref(y, x) = buf(i)
         Next
 
         ' Bits are taken low bit first, so p1(0, i) holds bit 0 and p1(7, i) holds bit 7 of byte
@@ -108,7 +108,7 @@ Public Class OBJReWrite
             Next
         Next
         Dim objimage As New Bitmap(PictureBox1.Width, PictureBox1.Height)
-        Dim PQ As Graphics = Graphics.FromImage(objimage)
+        Dim g As Graphics = Graphics.FromImage(objimage)
 
         Dim brush0 As New SolidBrush(Color.FromArgb(255, 50, 50, 50))
         Dim brush1 As New SolidBrush(Color.FromArgb(255, 100, 100, 100))
@@ -118,13 +118,13 @@ Public Class OBJReWrite
         For n As Integer = 0 To 7
             For m As Integer = 0 To 7
                 If PMem(m, n) = 0 Then
-                    PQ.FillRectangle(brush0, m * 8, n * 8, 8, 8)
+                    g.FillRectangle(brush0, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 1 Then
-                    PQ.FillRectangle(brush1, m * 8, n * 8, 8, 8)
+                    g.FillRectangle(brush1, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 2 Then
-                    PQ.FillRectangle(brush2, m * 8, n * 8, 8, 8)
+                    g.FillRectangle(brush2, m * 8, n * 8, 8, 8)
                 ElseIf PMem(m, n) = 3 Then
-                    PQ.FillRectangle(brush3, m * 8, n * 8, 8, 8)
+                    g.FillRectangle(brush3, m * 8, n * 8, 8, 8)
 
                 End If
             Next
@@ -134,14 +134,14 @@ Public Class OBJReWrite
         brush2.Dispose()
         brush3.Dispose()
         brushGo.Dispose()
-        PQ.Dispose()
+        g.Dispose()
         If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
         Me.PictureBox1.Image = objimage
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Code is inserted after the selection, so selected text is kept rather than replaced.
-        Dim myIP As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        Dim insertPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
         Dim LocStr As String
 
         Dim SelectReadyStr As String
@@ -190,9 +190,9 @@ Public Class OBJReWrite
 
         SetStr = SelectReadyStr & YLocStr & XLocStr & LocStr & OK_Str
         ' Assigning Text moves the caret, so it is put back at the start of the inserted code.
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(myIP, SetStr)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, SetStr)
         '元に戻す
-        Form1.TextBox1.Select(myIP, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         'フォーカスを戻す
         Form1.TextBox1.Focus()
         'スクロール

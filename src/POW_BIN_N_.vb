@@ -35,32 +35,32 @@ Public Class POW_BIN_N_
         Dim strPos As Integer = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
         Dim struby, stry, strb As String
         stry = ""
-        Dim rob As Boolean() = New Boolean(8) {}
-        rob(0) = RadioButton1.Checked
-        rob(1) = RadioButton2.Checked
-        rob(2) = RadioButton3.Checked
-        rob(3) = RadioButton4.Checked
-        rob(4) = RadioButton5.Checked
-        rob(5) = RadioButton6.Checked
-        rob(6) = RadioButton7.Checked
-        rob(7) = RadioButton8.Checked
+        Dim checks As Boolean() = New Boolean(8) {}
+        checks(0) = RadioButton1.Checked
+        checks(1) = RadioButton2.Checked
+        checks(2) = RadioButton3.Checked
+        checks(3) = RadioButton4.Checked
+        checks(4) = RadioButton5.Checked
+        checks(5) = RadioButton6.Checked
+        checks(6) = RadioButton7.Checked
+        checks(7) = RadioButton8.Checked
         ' Each mask is 2^(i+1)-1; ANDing an unsigned byte with it leaves the remainder, e.g. 200
         ' AND 15 = 8 = 200 mod 16.
-        Dim vry As Integer() = New Integer(9) {}
-        vry(0) = 1
-        vry(1) = 3
-        vry(2) = 7
-        vry(3) = 15
-        vry(4) = 31
-        vry(5) = 63
-        vry(6) = 127
-        vry(7) = 255
+        Dim masks As Integer() = New Integer(9) {}
+        masks(0) = 1
+        masks(1) = 3
+        masks(2) = 7
+        masks(3) = 15
+        masks(4) = 31
+        masks(5) = 63
+        masks(6) = 127
+        masks(7) = 255
         ' The radio buttons share one parent, so at most one is checked and one block is built.
         For i = 0 To 7
-            If rob(i) = True Then
-                stry = vbTab & ";--------Aを" & Str(vry(i) + 1) & "で割った余り--------" & vbCrLf
+            If checks(i) = True Then
+                stry = vbTab & ";--------Aを" & Str(masks(i) + 1) & "で割った余り--------" & vbCrLf
                 stry = stry & vbTab & "lda " & ComboBox1.Text & vbCrLf
-                stry = stry & vbTab & "and #" & Str(vry(i)) & vbCrLf
+                stry = stry & vbTab & "and #" & Str(masks(i)) & vbCrLf
 
             End If
         Next

@@ -11,25 +11,25 @@ Public Class Sound
             Exit Sub
         End If
 
-        Dim p As Integer, seikei As String
-        Dim ondai2 As Integer
+        Dim insertPos As Integer, seikei As String
+        Dim octave As Integer
         ' The insertion point is the end of the selection, so the selected text is kept and the
         ' new code goes after it.
-        p = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
+        insertPos = Form1.TextBox1.SelectionStart + Form1.TextBox1.SelectionLength
 
         wav = ComboBox2.Text
 
         Dim tyuni As String = ""
         ' Octave items come from Str and carry a leading space, which Val skips.
-        ondai2 = Val(ComboBox3.Text)
+        octave = Val(ComboBox3.Text)
         ' Each octave step appends "+12", so octave 2 with note RE emits "RE+12+12" and the
         ' assembler adds 24 to the note value.
-        For k = 0 To ondai2 - 1
+        For k = 0 To octave - 1
             tyuni = tyuni & "+12"
         Next
 
         ' The "FLQ" item gives 0 through Val.
-        Dim oct As Integer = Val(ComboBox4.Text)
+        Dim freq As Integer = Val(ComboBox4.Text)
         seikei = ComboBox1.SelectedItem
 
         Dim paramater As String
@@ -40,7 +40,7 @@ Public Class Sound
 
             If ComboBox3.Text = "" Then
                 '周波数方式
-                syuuha = 1790000 / ((oct + 1) * 16)
+                syuuha = 1790000 / ((freq + 1) * 16)
                 paramater = vbTab + "lda #LOW(" + Str(syuuha) + ")" + vbCrLf _
                 + vbTab + "sta $4002" + vbCrLf _
                 + vbTab + "lda #HIGH(" + Str(syuuha) + ")" _
@@ -48,7 +48,7 @@ Public Class Sound
                 + vbTab + ";jsr SoundPlay" + vbCrLf _
                 + vbTab + "lda #$FF" + vbCrLf _
                 + vbTab + "sta $4015" + vbCrLf _
-                + vbTab + ";周波数" + Str(oct) + "を再生します"
+                + vbTab + ";周波数" + Str(freq) + "を再生します"
             ElseIf seikei = "矩形波1" Then
                 paramater = vbTab + "lda #" + wav + tyuni + vbCrLf + vbTab + "sta <note" + vbCrLf + vbTab + "jsr SoundPlay" + vbCrLf + vbTab + ";ノート" + wav + "を再生します"
             ElseIf seikei = "矩形波2" Then
@@ -56,7 +56,7 @@ Public Class Sound
             ElseIf seikei = "三角波" Then
                 ' The Double quotient is rounded when stored in the Integer; for example 110 gives
                 ' 1790000 / (111 * 32) = 503.94, stored as 504.
-                syuuha = 1790000 / ((oct + 1) * 32)
+                syuuha = 1790000 / ((freq + 1) * 32)
                 paramater = vbTab + "lda #LOW(" + Str(syuuha) + ")" + vbCrLf _
                 + vbTab + "sta $400A" + vbCrLf _
                 + vbTab + "lda #HIGH(" + Str(syuuha) + ")" _
@@ -67,9 +67,9 @@ Public Class Sound
             End If
         End If
 
-        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(p, paramater)
+        Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(insertPos, paramater)
         ' Assigning Text resets the caret, so it is put back at the start of the inserted code.
-        Form1.TextBox1.Select(p, 0)
+        Form1.TextBox1.Select(insertPos, 0)
         Form1.TextBox1.Focus() '再度テキストボックスをアクティブにする
         Form1.TextBox1.ScrollToCaret() '選択箇所までスクロールする
 
@@ -85,14 +85,14 @@ Public Class Sound
         ComboBox1.Items.Add("三角波")
         ComboBox1.Items.Add("ノイズ")
 
-        Dim srt(48) As String
+        Dim noteNames(48) As String
 
         ' These names are emitted verbatim after "lda #", so renaming one changes the generated
         ' assembly.
-        srt(0) = "DO" : srt(1) = "DOS" : srt(2) = "RE" : srt(3) = "RES" : srt(4) = "MI" : srt(5) = "FA" : srt(6) = "FAS" : srt(7) = "SO" : srt(8) = "SOS" : srt(9) = "RA" : srt(10) = "RAS" : srt(11) = "SI"
+        noteNames(0) = "DO" : noteNames(1) = "DOS" : noteNames(2) = "RE" : noteNames(3) = "RES" : noteNames(4) = "MI" : noteNames(5) = "FA" : noteNames(6) = "FAS" : noteNames(7) = "SO" : noteNames(8) = "SOS" : noteNames(9) = "RA" : noteNames(10) = "RAS" : noteNames(11) = "SI"
 
         For i As Integer = 1 To 12
-            ComboBox2.Items.Add(srt(i - 1))
+            ComboBox2.Items.Add(noteNames(i - 1))
         Next
 
         For i As Integer = 0 To 5
