@@ -80,8 +80,8 @@ Public Class BGScroll
             Dim yL As String = vbTab & "STY $2005" & vbCrLf
 
 
-            Dim add_speed As String = bg & bomb & xH & xL & yH & yL
-            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(start, add_speed)
+            Dim InsertText As String = bg & bomb & xH & xL & yH & yL
+            Form1.TextBox1.Text = Form1.TextBox1.Text.Insert(start, InsertText)
             Form1.TextBox1.Select(start, 0)
             Form1.TextBox1.Focus()
             Form1.TextBox1.ScrollToCaret()
